@@ -319,6 +319,7 @@ Public Module modH1280MH
 #End Region
 
 #Region " 共通オブジェクト "
+    Public gobjCommDB As New jp.co.Brirolio.Vbac.common.clsCommDB
 #End Region
 
 End Module
