@@ -5,6 +5,19 @@ CREATE TABLE IF NOT EXISTS MESSAGE (
     NO      integer PRIMARY KEY,
     MSG     varchar(200) NOT NULL
 );
+INSERT INTO MESSAGE (NO, MSG) VALUES
+    (20, 'ファイルの処理中にエラーが発生しました。'),
+    (21, '指定されたファイルがありません。'),
+    (22, 'ファイルの選択を取り消しました。'),
+    (23, 'ＣＳＶ書出しを取り消しました。'),
+    (24, '印刷中です。しばらくお待ちください。'),
+    (25, '印刷が終了しました。'),
+    (26, 'ＣＳＶの書出し先を指定してください。'),
+    (27, 'ＣＳＶ書出しが終了しました。'),
+    (28, 'ＰＤＦの書出し先を指定してください。'),
+    (29, 'ＰＤＦファイルを作成します。'),
+    (90, '定義ファイルが読み込めません。定義を確認してください。')
+ON CONFLICT DO NOTHING;
 
 -- Products (one row per company, store and code; store 0 is the all-store row).
 CREATE TABLE IF NOT EXISTS SYOHN (
