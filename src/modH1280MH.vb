@@ -320,6 +320,38 @@ Public Module modH1280MH
 
 #Region " 共通オブジェクト "
     Public gobjCommDB As New jp.co.Brirolio.Vbac.common.clsCommDB
+    Public gobjTenpo As New clsTENPO                        ''//店舗
+    Public gobjBumon As New clsBUMON.mclsBUMON              ''//部門
+    Public gobjTanto As New clsTANTO                        ''//担当者
+    Public gobjSiire As New clsSIIRE                        ''//仕入先
+    Public gobjSystm As New clsSYSTM                        ''//システム
+    Public gobjMaker As New clsMAKER                        ''//メーカー
+    Public gobjClass As New clsCLASS                        ''//クラス
+    Public gobjHinban As New clsHINBAN                      ''//品番
+    Public gobjSname As New clsSNAME                        ''//その他名
+    Public gobjSyohn As New ProductTable.ProductRecords     ''//商品
+    Public gobjSyohnpr As New clsSYOHNPR                    ''//商品変更履歴
+    Public gobjLastSiire As New clsLASTSIIRE                ''//最終仕入先
+    Public gobjSyohn_H As New clsSYOHN_H                    ''//商品発注情報
+    Public gobjTaxMF As New clsTAXMF                        ''//消費税
+    Public gobj共通TAX As New cls共通TAX                    ''//消費税計算
+    Public gobj共通BUDUMI As New cls共通BUDUMI              ''//歩積み計算
+    Public gobjJan As New clsJAN                            ''//ＪＡＮチェック
+#End Region
+
+#Region " 共通関数 "
+    ''' <summary>Shift_JIS で intByte バイト以内に切る (２バイト文字は割らない)</summary>
+    Public Function gFncバイトカット(ByVal strData As String, ByVal intByte As Integer) As String
+        Dim encSJIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
+        Dim intLen As Integer = 0
+        Dim intCo As Integer = 0
+        For Each chrData As Char In strData
+            intLen += encSJIS.GetByteCount(New Char() {chrData})
+            If intLen > intByte Then Exit For
+            intCo += 1
+        Next
+        Return strData.Substring(0, intCo)
+    End Function
 #End Region
 
 End Module

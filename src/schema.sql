@@ -162,3 +162,63 @@ CREATE TABLE IF NOT EXISTS HINBAN (
     PGMID        varchar(20),
     PRIMARY KEY (KAISYA, MAKER, HINBAN)
 );
+
+-- Masters: BUMON, TAXMF, TENPO, MAKER, CLASS, SIIRE, TANTO, SNAME, SYSTM; sequence SYOHNSEQ_888.
+CREATE TABLE IF NOT EXISTS BUMON (
+    KAISYA       integer NOT NULL,
+    CD           integer NOT NULL,
+    NM           varchar(200),
+    URITAX       integer DEFAULT 0,
+    SIRTAX       integer DEFAULT 0,
+    PBAISU       integer DEFAULT 0,
+    TAXNO        integer DEFAULT 0,
+    BUDUMIP      numeric(13,2) DEFAULT 0,
+    BUDUMIKIN    numeric(13,2) DEFAULT 0,
+    PRIMARY KEY (KAISYA, CD)
+);
+
+CREATE TABLE IF NOT EXISTS TAXMF (
+    KAISYA       integer NOT NULL,
+    CD           integer NOT NULL,
+    RITU1        integer DEFAULT 0,
+    ZDATE        integer DEFAULT 0,
+    RITU2        integer DEFAULT 0,
+    PRIMARY KEY (KAISYA, CD)
+);
+
+CREATE TABLE IF NOT EXISTS TENPO (
+    KAISYA       integer NOT NULL,
+    CD           integer NOT NULL,
+    NM           varchar(200),
+    PRIMARY KEY (KAISYA, CD)
+);
+
+CREATE TABLE IF NOT EXISTS MAKER (LIKE TENPO INCLUDING ALL);
+CREATE TABLE IF NOT EXISTS CLASS (LIKE TENPO INCLUDING ALL);
+CREATE TABLE IF NOT EXISTS SIIRE (LIKE TENPO INCLUDING ALL);
+
+CREATE TABLE IF NOT EXISTS TANTO (
+    KAISYA       integer NOT NULL,
+    CD           bigint NOT NULL,
+    NM           varchar(200),
+    LEVEL        integer DEFAULT 0,
+    PASSWORD     integer DEFAULT 0,
+    PRIMARY KEY (KAISYA, CD)
+);
+
+CREATE TABLE IF NOT EXISTS SNAME (
+    KAISYA       integer NOT NULL,
+    MAIN         integer NOT NULL,
+    SUB          integer NOT NULL,
+    NM           varchar(200),
+    VALUE1       numeric(13,2) DEFAULT 0,
+    VALUE2       numeric(13,2) DEFAULT 0,
+    PRIMARY KEY (KAISYA, MAIN, SUB)
+);
+
+CREATE TABLE IF NOT EXISTS SYSTM (
+    KAISYA       integer PRIMARY KEY,
+    HASU         integer DEFAULT 0
+);
+
+CREATE SEQUENCE IF NOT EXISTS SYOHNSEQ_888 START 1;
