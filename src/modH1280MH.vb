@@ -320,6 +320,8 @@ Public Module modH1280MH
 
 #Region " 共通オブジェクト "
     Public gobjCommDB As New jp.co.Brirolio.Vbac.common.clsCommDB
+    Public gFrm店舗選択 As New Frm店舗選択
+    Public gobjPassWord As New FrmPassWord
 #End Region
 
 End Module
