@@ -337,6 +337,8 @@ Public Module modH1280MH
     Public gobj共通TAX As New cls共通TAX                    ''//消費税計算
     Public gobj共通BUDUMI As New cls共通BUDUMI              ''//歩積み計算
     Public gobjJan As New clsJAN                            ''//ＪＡＮチェック
+    Public gFrm店舗選択 As New Frm店舗選択
+    Public gobjPassWord As New FrmPassWord
 #End Region
 
 #Region " 共通関数 "
