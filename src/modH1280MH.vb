@@ -320,6 +320,7 @@ Public Module modH1280MH
 
 #Region " 共通オブジェクト "
     Public gobjCommDB As New jp.co.Brirolio.Vbac.common.clsCommDB
+    Public gobjSyohn配列 As New clsSYOHN配列.mclsSYOHN配列
 #End Region
 
 End Module

@@ -162,3 +162,65 @@ CREATE TABLE IF NOT EXISTS HINBAN (
     PGMID        varchar(20),
     PRIMARY KEY (KAISYA, MAKER, HINBAN)
 );
+
+-- Batch writer gobjSyohn配列: SYOHN_H, SYOHNPR, LASTSIIRE, TANAKAN.
+-- Order info (one row per company, store and code).
+CREATE TABLE IF NOT EXISTS SYOHN_H (
+    KAISYA       integer NOT NULL,
+    TENPO        integer NOT NULL,
+    CD           bigint NOT NULL,
+    HKUBN        integer DEFAULT 0,
+    HATEN        integer DEFAULT 0,
+    HALOT        numeric(13,2) DEFAULT 0,
+    TZAIKO       numeric(13,2) DEFAULT 0,
+    ZHADATE      integer DEFAULT 0,
+    HATDATE      integer DEFAULT 0,
+    SETDATE      integer DEFAULT 0,
+    HENDATE      integer DEFAULT 0,
+    KOSDATE      integer DEFAULT 0,
+    KOSTIME      integer DEFAULT 0,
+    TNMTNO       integer DEFAULT 0,
+    PGMID        varchar(20),
+    PRIMARY KEY (KAISYA, TENPO, CD)
+);
+
+-- Product change history: the PR fields, then the SYOHN row as written.
+CREATE TABLE IF NOT EXISTS SYOHNPR (
+    PR_MODE      integer DEFAULT 0,
+    PR_TNMTNO    integer DEFAULT 0,
+    PR_TANTO     bigint DEFAULT 0,
+    PR_PGMID     varchar(20),
+    PR_DATE      integer DEFAULT 0,
+    PR_TIME      integer DEFAULT 0,
+    LIKE SYOHN INCLUDING DEFAULTS
+);
+
+-- Last purchase (one row per company, store and code).
+CREATE TABLE IF NOT EXISTS LASTSIIRE (
+    KAISYA       integer NOT NULL,
+    TENPO        integer NOT NULL,
+    CD           bigint NOT NULL,
+    DATE         integer DEFAULT 0,
+    SIIRE        integer DEFAULT 0,
+    UKINS        numeric(13,2) DEFAULT 0,
+    UKIN         numeric(13,2) DEFAULT 0,
+    DKINS        numeric(13,2) DEFAULT 0,
+    DKIN         numeric(13,2) DEFAULT 0,
+    KOSDATE      integer DEFAULT 0,
+    KOSTIME      integer DEFAULT 0,
+    TNMTNO       integer DEFAULT 0,
+    PGMID        varchar(20),
+    PRIMARY KEY (KAISYA, TENPO, CD)
+);
+
+-- Work rows: the (store, code) pairs one terminal is importing.
+CREATE TABLE IF NOT EXISTS TANAKAN (
+    KAISYA       integer NOT NULL,
+    TENPO        integer NOT NULL,
+    TNMTNO       integer NOT NULL,
+    TTENPO       integer DEFAULT 0,
+    TBUMON       integer DEFAULT 0,
+    TJAN         bigint DEFAULT 0,
+    TYOU         integer DEFAULT 0,
+    TANA         integer DEFAULT 0
+);
