@@ -339,6 +339,7 @@ Public Module modH1280MH
     Public gobjJan As New clsJAN                            ''//ＪＡＮチェック
     Public gFrm店舗選択 As New Frm店舗選択
     Public gobjPassWord As New FrmPassWord
+    Public gobjSyohn配列 As New clsSYOHN配列.mclsSYOHN配列
 #End Region
 
 #Region " 共通関数 "
