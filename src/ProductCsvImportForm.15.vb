@@ -377,7 +377,7 @@ Partial Public Class ProductCsvImportForm
             Me.lblTenpo.Visible = False
             Me.lblTenpoNM.Visible = False
         End If
-        lblTiTle.Text = Trim(gstrH1280MHTitle)
+        TitleLabel.Text = Trim(gstrH1280MHTitle)
 
         If gint1LineFlag = 1 Then
             ' An empty gstr種別 gives the message without the type name.
