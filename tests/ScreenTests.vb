@@ -35,4 +35,70 @@ Public Class ScreenTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ChecksMarkNumericZeroByteAndClassErrorsAndDuplicates()
+        Dim strFile = ScreenDriver.WriteCsv("checks.csv",
+            GoodRows(0),
+            ScreenDriver.Row(1, "49ABC", 3, "数字でない", 7, 10, 104, 1),
+            ScreenDriver.Row(1, "4902102072618", 3, "部門ゼロ", 7, 0, 104, 1),
+            ScreenDriver.Row(1, "4902102072618", 3, New String("あ"c, 26), 7, 10, 104, 1),
+            ScreenDriver.Row(1, "123456789012345", 3, "桁あふれ", 7, 10, 104, 1),
+            ScreenDriver.Row(1, "4902102072618", 3, "税区分", 7, 10, 11, 5, 104, 1),
+            ScreenDriver.Row(1, "4902102072618", 3, "部門なし", 7, 99, 104, 1),
+            GoodRows(0))
+        Using s As New ScreenDriver
+            s.Read(strFile)
+            Assert.Equal({" ,(重複:8)", " ,商品(N)", " ,部門(Z)", " ,商品名漢字(B)", " ,商品(B)", " ,税(売上)(C)", " ,部門(99)", " "},
+                         gudtSYOHN.Skip(1).Select(Function(x) x.mstrErr).ToArray())
+            Assert.Equal({"1", "7"}, {s.Form.lblOK_Co.Text, s.Form.lblNG_Co.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShiftF1ChangesStaffOnlyWithTheRightPassword()
+        Using s As New ScreenDriver
+            For Each strPass In {"1", "1234"}
+                s.Answer(Sub(f)
+                             f.Controls.OfType(Of ListView)().First().Items.Cast(Of ListViewItem)().First(Function(x) x.Text = "2").Selected = True
+                             f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
+                         End Sub)
+                s.Answer(Sub(f)
+                             f.Controls.OfType(Of TextBox)().First().Text = strPass
+                             f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
+                         End Sub)
+                If strPass = "1" Then s.Answer(Sub(f) f.Close()) : s.Answer(Sub(f) f.Close()) ' the message, then the lookup again: cancelled
+                s.Press(13)
+                If strPass = "1" Then Assert.Equal({"1", "山田"}, {CStr(glngIni担当者), s.Form.CntHP.mcntHP_NAME(9)})
+            Next
+            Assert.Equal({"00002", "佐藤"}, {s.Form.CntHP.mcntHP_NAME(8), s.Form.CntHP.mcntHP_NAME(9)})
+            Assert.Equal(2L, glngIni担当者)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub F3ClearsTheScreenAndResetsTheKeys()
+        Using s As New ScreenDriver
+            s.Read(ScreenDriver.WriteCsv("f3.csv", GoodRows))
+            s.Press(3)
+            Assert.Equal({"", "", ""}, {s.Form.lblRead_Co.Text, s.Form.lblOK_Co.Text, s.Form.txtCSV_File.Text})
+            Assert.True(s.Key(11) AndAlso Not s.Key(10) AndAlso Not s.Key(12))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub F1ClosesAndSavesTheSettings()
+        Dim strSetting = TestDatabase.SettingsPath()
+        Dim strSaved = File.ReadAllText(strSetting)
+        Try
+            Using s As New ScreenDriver
+                glngIni担当者 = 2
+                s.Press(1)
+                Assert.True(s.Form.IsDisposed OrElse Not s.Form.Visible)
+            End Using
+            Assert.Contains("<Xml担当者>00002</Xml担当者>", File.ReadAllText(strSetting))
+        Finally
+            File.WriteAllText(strSetting, strSaved)
+        End Try
+    End Sub
+
 End Class
