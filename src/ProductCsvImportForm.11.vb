@@ -141,7 +141,7 @@ Partial Public Class ProductCsvImportForm
                                     intJ = intJ + 1
                                     '品番毎の税区分を求める
                                     If gintAutoTaxInOut_Up = 1 Then
-                                        SubBumonTaxkubn_Get_Insert(intLine)
+                                        SubBumonTaxkubn_Get_Update(intLine)
                                         SubAutoTaxInOut_Main(intLine)      '値更新
                                     End If
                                     SubBumonBudumi(intLine)
@@ -252,7 +252,7 @@ Partial Public Class ProductCsvImportForm
                                         If gintAutoTaxInOut_Up = 1 Then
                                             ' In this branch the row routines run again on the
                                             ' same row for every store it matches.
-                                            SubBumonTaxkubn_Get_Insert(intLine)
+                                            SubBumonTaxkubn_Get_Update(intLine)
                                             SubAutoTaxInOut_Main(intLine)      '値更新
                                         End If
                                         SubBumonBudumi(intLine)
@@ -357,7 +357,7 @@ Partial Public Class ProductCsvImportForm
                                 intJ = intJ + 1
                                 '品番毎の税区分を求める
                                 If gintAutoTaxInOut_Up = 1 Then
-                                    SubBumonTaxkubn_Get_Insert(intLine)
+                                    SubBumonTaxkubn_Get_Update(intLine)
                                     SubAutoTaxInOut_Main(intLine)      '値更新
                                 End If
                                 SubBumonBudumi(intLine)
@@ -443,7 +443,7 @@ Partial Public Class ProductCsvImportForm
                                     intJ = intJ + 1
                                     '品番毎の税区分を求める
                                     If gintAutoTaxInOut_Up = 1 Then
-                                        SubBumonTaxkubn_Get_Insert(intLine)
+                                        SubBumonTaxkubn_Get_Update(intLine)
                                         SubAutoTaxInOut_Main(intLine)      '値更新
                                     End If
                                     SubBumonBudumi(intLine)

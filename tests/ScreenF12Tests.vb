@@ -108,4 +108,17 @@ Public Class ScreenF12Tests
         Assert.Equal("1:4901234567894 2:4901234567894 2:4902102072618", Rows("SYOHN_H", "TENPO,CD"))
     End Sub
 
+    <Fact>
+    Public Sub F12TaxClassComesFromTheDepartmentForNewAndFromTheStoredProductForChanged()
+        ' Each line's store; 売上税区分 and 売価(税込) not imported; option 999/227 (tax worked out on insert and update) on.
+        Using s = Defined("店舗,0000,000", "店舗,0001,025", "税(売上),0001", "税(売上),0000", "売価(税込),0001,027", "売価(税込),0000,027")
+            gintAutoTaxInOut_In = 1 : gintAutoTaxInOut_Up = 1
+            Stored(1, JAN2, "旧", 10, 2)
+            ' Department 20 and the stored product are tax class 2 (no tax), department 10 is class 1 (10 %).
+            Assert.Equal(Done & " 3 2 1 3 1", Run(s, Item(JAN1, "りんご", 20, "", 100, 60, 25, 1), Item(JAN3, "ぶどう", 10, "", 100, 60, 25, 1),
+                                                   Item(JAN2, "みかん", 10, "", 200, 150, 25, 1)))
+        End Using
+        Assert.Equal("4900000000016:110.00:66.00 4901234567894:100.00:60.00 4902102072618:200.00:150.00", Rows("SYOHN", "CD,UKINS,DKINS"))
+    End Sub
+
 End Class
