@@ -36,10 +36,10 @@ Public Class ScreenF12Tests
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(s.Form.lblTenpo, {EventArgs.Empty})
     End Sub
 
-    ''' <summary>F11/F10 on a CSV of these rows, then F12: the closing message and the counts shown with it (処理 新規 変更 最終仕入 品番).</summary>
+    ''' <summary>F11/F10 on a CSV of these rows (if any), then F12: the closing message and the counts shown with it (処理 新規 変更 最終仕入 品番).</summary>
     Private Shared Function Run(s As ScreenDriver, ParamArray strRows() As String) As String
         Dim strShown As String = Nothing
-        s.Read(ScreenDriver.WriteCsv("f12.csv", strRows))
+        If strRows.Length > 0 Then s.Read(ScreenDriver.WriteCsv("f12.csv", strRows))
         s.Answer(Sub(f)
                      With s.Form
                          strShown = String.Join(" ", f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f),
@@ -119,6 +119,28 @@ Public Class ScreenF12Tests
                                                    Item(JAN2, "みかん", 10, "", 200, 150, 25, 1)))
         End Using
         Assert.Equal("4900000000016:110.00:66.00 4901234567894:100.00:60.00 4902102072618:200.00:150.00", Rows("SYOHN", "CD,UKINS,DKINS"))
+    End Sub
+
+    <Fact>
+    Public Sub F12WritesOnlyTheTickedKindAndNeedsStoresAndAKind()
+        Using s As New ScreenDriver
+            Stored(1, JAN2, "旧", 20, 0)
+            s.Read(ScreenDriver.WriteCsv("f12.csv", Item(JAN1, "りんご", 10, "", 100, 60), Item(JAN2, "みかん", 20, "", 200, 150)))
+            s.Press(12)
+            s.Form.chkNEW.Checked = False : s.Form.chkUPDATE.Checked = False
+            s.Press(12)
+            Assert.Equal({"対象店舗が設定されていません。", "データーの変更条件（新規・変更）が設定されていません。"}, s.Messages)
+            ' 変更 only: the stored みかん is changed, りんご not added.
+            s.Form.chkUPDATE.Checked = True
+            ChooseStores(s, 0)
+            Assert.Equal(Done & " 2  1 1 1", Run(s))
+            Assert.Equal("1:4902102072618:みかん", Rows("SYOHN", "TENPO,CD,NM"))
+            ' 新規 only: りんご added, the stored みかん left as it is.
+            s.Form.chkNEW.Checked = True : s.Form.chkUPDATE.Checked = False
+            ChooseStores(s, 0)
+            Assert.Equal(Done & " 2 1  1 0", Run(s, Item(JAN1, "りんご", 10, "", 100, 60), Item(JAN2, "みかん２", 20, "", 200, 150)))
+            Assert.Equal("1:4901234567894:りんご 1:4902102072618:みかん", Rows("SYOHN", "TENPO,CD,NM"))
+        End Using
     End Sub
 
 End Class
