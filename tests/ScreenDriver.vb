@@ -17,12 +17,7 @@ Public Class ScreenDriver
     Public Shared ReadOnly Dir As String = AppDomain.CurrentDomain.BaseDirectory
 
     Public Sub New(Optional ByVal blnKeepDefinition As Boolean = False)
-        ' The form's FormClosed releases the global objects: make them anew as the program starts them.
-        For Each fld As FieldInfo In GetType(modH1280MH).GetFields(BindingFlags.Public Or BindingFlags.Static)
-            If fld.Name.StartsWith("gobj") OrElse fld.Name.StartsWith("gFrm") OrElse fld.Name.StartsWith("gdtb") Then
-                fld.SetValue(Nothing, Activator.CreateInstance(fld.FieldType))
-            End If
-        Next
+        NewGlobals()
         Sql(File.ReadAllText(Path.Combine(Dir, "data", "masters.sql")))
         If Not blnKeepDefinition Then File.Delete(DefinitionFile)
         mTimer.Start()
@@ -114,10 +109,20 @@ Public Class ScreenDriver
         Return CType(GetType(ProductCsvImportForm).GetField(strName, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Form), T)
     End Function
 
+    ''' <summary>The form's FormClosed releases the global objects: make them anew as the program starts them.</summary>
+    Private Shared Sub NewGlobals()
+        For Each fld As FieldInfo In GetType(modH1280MH).GetFields(BindingFlags.Public Or BindingFlags.Static)
+            If fld.Name.StartsWith("gobj") OrElse fld.Name.StartsWith("gFrm") OrElse fld.Name.StartsWith("gdtb") Then
+                fld.SetValue(Nothing, Activator.CreateInstance(fld.FieldType))
+            End If
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         mTimer.Stop()
         If Not Form.IsDisposed Then Form.Close()
         Form.Dispose()
+        NewGlobals()        ' and again for the tests that use the globals without the form
     End Sub
 
 End Class
