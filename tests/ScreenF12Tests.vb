@@ -143,4 +143,31 @@ Public Class ScreenF12Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub F12AllStoreModeKeepsProductsUnderStore0AndCopiesThemToTheChosenStores()
+        Using s As New ScreenDriver
+            gint店舗固定 = 1                  ' option 999/40
+            Stored(0, JAN2, "旧", 20, 0)
+            ChooseStores(s, 1, 2)
+            Assert.Equal(Done & " 2 1 1 4 1", Run(s, Item(JAN1, "りんご", 10, "", 100, 60), Item(JAN2, "みかん", 20, "", 200, 150)))
+        End Using
+        Assert.Equal("0:4901234567894:りんご 0:4902102072618:みかん", Rows("SYOHN", "TENPO,CD,NM"))
+        Assert.Equal("2:4901234567894:りんご 2:4902102072618:みかん 3:4901234567894:りんご 3:4902102072618:みかん", Rows("SSYOHN", "TENPO,CD,NM"))
+        Assert.Equal("1:0:4901234567894 2:0:4902102072618", Rows("SYOHNPR", "PR_MODE,TENPO,CD"))
+        Assert.Equal("0:4901234567894 0:4902102072618", Rows("SYOHN_H", "TENPO,CD"))
+    End Sub
+
+    <Fact>
+    Public Sub F12FailureShowsTheErrorAndCommitsNoProduct()
+        Using s As New ScreenDriver
+            ScreenDriver.Sql("INSERT INTO HINBAN (KAISYA, MAKER, HINBAN) VALUES (1, 100, '')")   ' added behind the screen's back: its insert fails
+            ChooseStores(s, 0)
+            s.Read(ScreenDriver.WriteCsv("f12.csv", Item(JAN1, "りんご", 10, "", 100, 60)))
+            s.Press(12)
+            Assert.Equal({"実行中にエラーが発生しました。"}, s.Messages)
+            Assert.Equal(0L, CLng(ScreenDriver.Scalar("SELECT COUNT(*) FROM SYOHN WHERE KAISYA = 1")))
+            Assert.False(s.Key(12))
+        End Using
+    End Sub
+
 End Class
