@@ -16,6 +16,8 @@ Public Class ScreenDriver
     Private WithEvents mTimer As New Timer With {.Interval = 150}
     Public Shared ReadOnly Dir As String = AppDomain.CurrentDomain.BaseDirectory
 
+    Private ReadOnly mstrSettings As String = File.ReadAllText(TestDatabase.SettingsPath())
+
     Public Sub New(Optional ByVal blnKeepDefinition As Boolean = False)
         NewGlobals()
         Sql(File.ReadAllText(Path.Combine(Dir, "data", "masters.sql")))
@@ -122,6 +124,7 @@ Public Class ScreenDriver
         mTimer.Stop()
         If Not Form.IsDisposed Then Form.Close()
         Form.Dispose()
+        File.WriteAllText(TestDatabase.SettingsPath(), mstrSettings)    ' closing the form wrote them
         NewGlobals()        ' and again for the tests that use the globals without the form
     End Sub
 

@@ -87,18 +87,12 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub F1ClosesAndSavesTheSettings()
-        Dim strSetting = TestDatabase.SettingsPath()
-        Dim strSaved = File.ReadAllText(strSetting)
-        Try
-            Using s As New ScreenDriver
-                glngIni担当者 = 2
-                s.Press(1)
-                Assert.True(s.Form.IsDisposed OrElse Not s.Form.Visible)
-            End Using
-            Assert.Contains("<Xml担当者>00002</Xml担当者>", File.ReadAllText(strSetting))
-        Finally
-            File.WriteAllText(strSetting, strSaved)
-        End Try
+        Using s As New ScreenDriver
+            glngIni担当者 = 2
+            s.Press(1)
+            Assert.True(s.Form.IsDisposed OrElse Not s.Form.Visible)
+            Assert.Contains("<Xml担当者>00002</Xml担当者>", File.ReadAllText(TestDatabase.SettingsPath()))
+        End Using
     End Sub
 
 End Class
