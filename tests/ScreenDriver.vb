@@ -17,18 +17,22 @@ Public Class ScreenDriver
     Public Shared ReadOnly Dir As String = AppDomain.CurrentDomain.BaseDirectory
 
     Public Sub New(Optional ByVal blnKeepDefinition As Boolean = False)
-        ' The form's FormClosed releases the global objects: make them anew as the program starts them.
-        For Each fld As FieldInfo In GetType(modH1280MH).GetFields(BindingFlags.Public Or BindingFlags.Static)
-            If fld.Name.StartsWith("gobj") OrElse fld.Name.StartsWith("gFrm") OrElse fld.Name.StartsWith("gdtb") Then
-                fld.SetValue(Nothing, Activator.CreateInstance(fld.FieldType))
-            End If
-        Next
+        NewGlobals()
         Sql(File.ReadAllText(Path.Combine(Dir, "data", "masters.sql")))
         If Not blnKeepDefinition Then File.Delete(DefinitionFile)
         mTimer.Start()
         Form = New ProductCsvImportForm
         Form.Show()
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>The form's FormClosed releases the global objects: make them anew as the program starts them.</summary>
+    Private Shared Sub NewGlobals()
+        For Each fld As FieldInfo In GetType(modH1280MH).GetFields(BindingFlags.Public Or BindingFlags.Static)
+            If fld.Name.StartsWith("gobj") OrElse fld.Name.StartsWith("gFrm") OrElse fld.Name.StartsWith("gdtb") Then
+                fld.SetValue(Nothing, Activator.CreateInstance(fld.FieldType))
+            End If
+        Next
     End Sub
 
     Public Shared ReadOnly Property DefinitionFile As String
@@ -61,8 +65,9 @@ Public Class ScreenDriver
     End Function
 
     Private Sub mTimer_Tick(sender As Object, e As EventArgs) Handles mTimer.Tick
-        Dim frmTop As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault()
-        If frmTop Is Nothing OrElse frmTop Is Form OrElse Not frmTop.Visible Then Exit Sub
+        ' The top visible form: Mono leaves its hidden print status dialog among the open forms.
+        Dim frmTop As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible)
+        If frmTop Is Nothing OrElse frmTop Is Form Then Exit Sub
         If mAnswers.Count > 0 Then
             mAnswers.Dequeue()(frmTop)
         ElseIf frmTop.GetType().Name = "MessageBoxForm" Then
@@ -118,6 +123,7 @@ Public Class ScreenDriver
         mTimer.Stop()
         If Not Form.IsDisposed Then Form.Close()
         Form.Dispose()
+        NewGlobals()                ' the other test classes use the globals as the module made them
     End Sub
 
 End Class
