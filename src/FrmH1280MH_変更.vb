@@ -217,7 +217,7 @@ Partial Public Class FrmH1280MH_変更
     End Function
 
     Private Sub subField_Set(ByVal intI As Integer, ByVal strValue As String)
-        Dim objData As Object = hXml画面定義
+        Dim objData As ValueType = hXml画面定義                 ''//Object だと VB が引数で箱を写すので ValueType
         GetType(ProductCsvImportForm.XmlData).GetField(mstr行Field(intI)).SetValue(objData, strValue)
         hXml画面定義 = CType(objData, ProductCsvImportForm.XmlData)
     End Sub
