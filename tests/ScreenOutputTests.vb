@@ -130,4 +130,29 @@ Public Class ScreenOutputTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ShiftF5ChangesTheReadFolderForF11AndF1SavesIt()
+        Dim strIni = Path.Combine(ScreenDriver.Dir, "INI", "Setting.xml")
+        Dim bytIni = File.ReadAllBytes(strIni)
+        Dim strFolder = Path.Combine(ScreenDriver.Dir, "CSV_in")
+        Directory.CreateDirectory(strFolder)
+        File.Copy(ScreenDriver.WriteCsv("set.csv", ScreenDriver.Row(1, "4901234567894", 3, "りんご", 7, 10, 104, 1)), Path.Combine(strFolder, "set.csv"), True)
+        Try
+            Using s As New ScreenDriver
+                s.Answer(Sub(f)
+                             f.Controls.OfType(Of TextBox)().First().Text = strFolder
+                             f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
+                         End Sub)
+                s.Press(17)
+                s.AnswerFile("set.csv")
+                s.Press(11)
+                Assert.Equal({Path.Combine(strFolder, "set.csv"), "1"}, {s.Form.txtCSV_File.Text, s.Form.lblRead_Co.Text})
+                s.Press(1)
+                Assert.Contains("<XmlCSV_READ_PATH>" & strFolder & "</XmlCSV_READ_PATH>", File.ReadAllText(strIni))
+            End Using
+        Finally
+            File.WriteAllBytes(strIni, bytIni)
+        End Try
+    End Sub
+
 End Class
