@@ -28,6 +28,15 @@ Public Class ScreenDriver
         Application.DoEvents()
     End Sub
 
+    ''' <summary>The form's FormClosed releases the global objects: make them anew as the program starts them.</summary>
+    Private Shared Sub NewGlobals()
+        For Each fld As FieldInfo In GetType(modH1280MH).GetFields(BindingFlags.Public Or BindingFlags.Static)
+            If fld.Name.StartsWith("gobj") OrElse fld.Name.StartsWith("gFrm") OrElse fld.Name.StartsWith("gdtb") Then
+                fld.SetValue(Nothing, Activator.CreateInstance(fld.FieldType))
+            End If
+        Next
+    End Sub
+
     Public Shared ReadOnly Property DefinitionFile As String
         Get
             Return Path.Combine(Dir, "INI", "H1280MH_商品CSV取込.xml")
@@ -58,8 +67,9 @@ Public Class ScreenDriver
     End Function
 
     Private Sub mTimer_Tick(sender As Object, e As EventArgs) Handles mTimer.Tick
-        Dim frmTop As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault()
-        If frmTop Is Nothing OrElse frmTop Is Form OrElse Not frmTop.Visible Then Exit Sub
+        ' The top visible form: Mono leaves its hidden print status dialog among the open forms.
+        Dim frmTop As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible)
+        If frmTop Is Nothing OrElse frmTop Is Form Then Exit Sub
         If mAnswers.Count > 0 Then
             mAnswers.Dequeue()(frmTop)
         ElseIf frmTop.GetType().Name = "MessageBoxForm" Then
@@ -110,15 +120,6 @@ Public Class ScreenDriver
     Public Function Field(Of T)(ByVal strName As String) As T
         Return CType(GetType(ProductCsvImportForm).GetField(strName, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Form), T)
     End Function
-
-    ''' <summary>The form's FormClosed releases the global objects: make them anew as the program starts them.</summary>
-    Private Shared Sub NewGlobals()
-        For Each fld As FieldInfo In GetType(modH1280MH).GetFields(BindingFlags.Public Or BindingFlags.Static)
-            If fld.Name.StartsWith("gobj") OrElse fld.Name.StartsWith("gFrm") OrElse fld.Name.StartsWith("gdtb") Then
-                fld.SetValue(Nothing, Activator.CreateInstance(fld.FieldType))
-            End If
-        Next
-    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         mTimer.Stop()
