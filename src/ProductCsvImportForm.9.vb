@@ -426,6 +426,7 @@ Partial Public Class ProductCsvImportForm
             ' The screen is reset only after a successful run.
             Call sub画面初期化()
         Else
+            mtrnOracle.Rollback()
             MsgBox("実行中にエラーが発生しました。")
             Exit Sub
         End If

@@ -167,6 +167,11 @@ Public Class ScreenF12Tests
             Assert.Equal({"実行中にエラーが発生しました。"}, s.Messages)
             Assert.Equal(0L, CLng(ScreenDriver.Scalar("SELECT COUNT(*) FROM SYOHN WHERE KAISYA = 1")))
             Assert.False(s.Key(12))
+            ' The failed run is rolled back, so a run after F3 starts its own transaction.
+            ScreenDriver.Sql("DELETE FROM HINBAN WHERE KAISYA = 1")
+            s.Press(3)
+            ChooseStores(s, 0)
+            Assert.Equal(Done & " 1 1 0 1 0", Run(s, Item(JAN1, "りんご", 10, "", 100, 60)))
         End Using
     End Sub
 
