@@ -148,13 +148,16 @@ Partial Public Class ProductCsvImportForm
         '担当者チェック
         Call subTANTO_Get(False)
 
-        ' The loop ends only once slot 8 holds a code above zero. A cancelled lookup leaves the
-        ' slot unchanged, so the check repeats. There is no other way out of it.
+        ' The loop ends only once slot 8 holds a code above zero that the check accepted. A
+        ' cancelled lookup leaves the staff unaccepted, so the check repeats. There is no other way
+        ' out of it.
         CntHP.mcntHP_NAME(8) = Format(glngIni担当者, "####0")
         ' With False no password is asked here. A code picked through the lookup is checked with
-        ' True inside subHome_Key_Down, which asks for the password.
-        Do While CLng(CntHP.mcntHP_NAME(8)) <= 0
+        ' True inside subHome_Key_Down, which asks for the password. Slot 8 is set back to the staff
+        ' in force each time, so a picked code that was rejected is not checked again without it.
+        Do While CLng(CntHP.mcntHP_NAME(8)) <= 0 OrElse mblnERR_On
             Call subTANTO_Get(False)
+            CntHP.mcntHP_NAME(8) = Format(glngIni担当者, "####0")
         Loop
         CntHP.mcntHP_Disp()
 

@@ -18,10 +18,12 @@ Public Class ScreenDriver
 
     Private ReadOnly mstrSettings As String = File.ReadAllText(TestDatabase.SettingsPath())
 
-    Public Sub New(Optional ByVal blnKeepDefinition As Boolean = False)
+    ''' <param name="actStart">Answers to the modal windows that the start opens.</param>
+    Public Sub New(Optional ByVal blnKeepDefinition As Boolean = False, Optional ByVal actStart As Action(Of Form)() = Nothing)
         NewGlobals()
         Sql(File.ReadAllText(Path.Combine(Dir, "data", "masters.sql")))
         If Not blnKeepDefinition Then File.Delete(DefinitionFile)
+        If actStart IsNot Nothing Then Array.ForEach(actStart, AddressOf Answer)
         mTimer.Start()
         Form = New ProductCsvImportForm
         Form.Show()

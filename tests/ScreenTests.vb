@@ -76,6 +76,30 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub StartWithAnUnregisteredStaffAsksUntilAStaffIsAccepted()
+        Dim strSettings = File.ReadAllText(TestDatabase.SettingsPath())
+        Dim pick = Function(strCD As String) Sub(f As Form)
+                                                 f.Controls.OfType(Of ListView)().First().Items.Cast(Of ListViewItem)().First(Function(x) x.Text = strCD).Selected = True
+                                                 f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
+                                             End Sub
+        Dim cancel As Action(Of Form) = Sub(f) f.Close()
+        Dim wrongPassword As Action(Of Form) = Sub(f)
+                                                   f.Controls.OfType(Of TextBox)().First().Text = "1"
+                                                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
+                                               End Sub
+        File.WriteAllText(TestDatabase.SettingsPath(), strSettings.Replace("<Xml担当者>00001<", "<Xml担当者>00099<"))
+        Try
+            ' Lookup cancelled; staff 2 with a wrong password, the message, lookup cancelled; staff 1.
+            Using s As New ScreenDriver(actStart:={cancel, pick("2"), wrongPassword, cancel, cancel, pick("1")})
+                Assert.Equal({"1", "山田"}, {s.Form.CntHP.mcntHP_NAME(8), s.Form.CntHP.mcntHP_NAME(9)})
+                Assert.Equal(1L, glngIni担当者)
+            End Using
+        Finally
+            File.WriteAllText(TestDatabase.SettingsPath(), strSettings)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub F3ClearsTheScreenAndResetsTheKeys()
         Using s As New ScreenDriver
             s.Read(ScreenDriver.WriteCsv("f3.csv", GoodRows))
