@@ -264,7 +264,9 @@ Partial Public Class ProductCsvImportForm
         With gudt項目Data(3)
             '自動の場合
             If .intSyohnAuto = 1 Then
-                Call FncCSV検索処理_Go()
+                If FncCSV検索処理_Go() = False Then
+                    FncCSV検索処理 = False
+                End If
             Else
                 ' Without automatic numbering the product code must come from a CSV column, so
                 ' item 3 needs a column number.

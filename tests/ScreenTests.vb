@@ -25,6 +25,12 @@ Public Class ScreenTests
     Public Sub F11CountsTheRowsAndF10GivesOkAndNgCounts()
         Dim strFile = ScreenDriver.WriteCsv("f10.csv", GoodRows.Concat({ScreenDriver.Row(1, "4901234567890", 3, "check digit", 7, 10, 104, 1)}).ToArray())
         Using s As New ScreenDriver
+            ' Automatic numbering (set on the definition form) and the dialog cancelled: nothing to read.
+            gudt項目Data(3).intSyohnAuto = 1
+            s.Answer(Sub(f) f.Close())
+            s.Press(11)
+            Assert.False(s.Key(10))
+            gudt項目Data(3).intSyohnAuto = 0
             s.AnswerFile(strFile)
             s.Press(11)
             Assert.Equal("3", s.Form.lblRead_Co.Text)
