@@ -73,7 +73,7 @@ Partial Public Class ProductCsvImportForm
         Catch ex As Exception
             gobjCommDB.psbログ出力ERR(gstrPGMID, strSQL, Nothing)
         End Try
-        mdrdMate.Close()
+        If mdrdMate IsNot Nothing Then mdrdMate.Close()
         rtn = intSeqDB   '１リリース時
 
         Return rtn

@@ -911,7 +911,7 @@ Partial Public Class ProductCsvImportForm
         End Try
 
         'データリーダークロース
-        mdrdMate.Close()
+        If mdrdMate IsNot Nothing Then mdrdMate.Close()
 
         Return result
 

@@ -19,9 +19,10 @@ Public Class ScreenDriver
     Private ReadOnly mstrSettings As String = File.ReadAllText(TestDatabase.SettingsPath())
 
     ''' <param name="actStart">Answers to the modal windows that the start opens.</param>
-    Public Sub New(Optional ByVal blnKeepDefinition As Boolean = False, Optional ByVal actStart As Action(Of Form)() = Nothing)
+    ''' <param name="strSql">Run after the masters are loaded, before the start.</param>
+    Public Sub New(Optional ByVal blnKeepDefinition As Boolean = False, Optional ByVal actStart As Action(Of Form)() = Nothing, Optional ByVal strSql As String = "")
         NewGlobals()
-        Sql(File.ReadAllText(Path.Combine(Dir, "data", "masters.sql")))
+        Sql(File.ReadAllText(Path.Combine(Dir, "data", "masters.sql")) & strSql)
         If Not blnKeepDefinition Then File.Delete(DefinitionFile)
         If actStart IsNot Nothing Then Array.ForEach(actStart, AddressOf Answer)
         mTimer.Start()

@@ -82,6 +82,18 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub StartGoesOnWhenTheDepartmentsCannotBeRead()
+        Try
+            Using s As New ScreenDriver(strSql:="ALTER TABLE BUMON RENAME TO BUMON_OFF;")
+                Assert.True(s.Key(11))
+                Assert.Equal({0, 1}, {gdtbBumon.Rows.Count, gdtbTax.Rows.Count})
+            End Using
+        Finally
+            ScreenDriver.Sql("ALTER TABLE IF EXISTS BUMON_OFF RENAME TO BUMON")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub StartWithAnUnregisteredStaffAsksUntilAStaffIsAccepted()
         Dim strSettings = File.ReadAllText(TestDatabase.SettingsPath())
         Dim pick = Function(strCD As String) Sub(f As Form)
