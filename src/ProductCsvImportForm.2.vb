@@ -139,7 +139,6 @@ Partial Class ProductCsvImportForm
             .mudtSNAME(0).mintKAISYA = gintIni会社
             .mudtSNAME(0).mintMAIN = 999
             .mudtSNAME(0).mlngSUB = 83
-            .mudtSNAME(0).mlngSUB = 48
             If .fncその他名_get() = True Then
                 gintJAN_Head = Convert.ToInt32(.mudtSNAME(0).mdecVALUE1)
             End If

@@ -18,6 +18,7 @@ Public Class ScreenTests
             Assert.False(s.Key(10) OrElse s.Key(12) OrElse s.Key(5))
             Assert.True(File.Exists(ScreenDriver.DefinitionFile))
             Assert.Equal("商品ＣＳＶ取込オリジナル", s.Form.TitleLabel.Text)
+            Assert.Equal(20, gintJAN_Head)      ' option 999/83
         End Using
     End Sub
 

@@ -16,7 +16,7 @@ INSERT INTO CLASS (KAISYA, CD, NM) VALUES (1, 5, 'クラス５');
 INSERT INTO SIIRE (KAISYA, CD, NM) VALUES (1, 300, '仕入先Ａ');
 INSERT INTO TANTO (KAISYA, CD, NM, LEVEL, PASSWORD) VALUES (1, 1, '山田', 9, 0), (1, 2, '佐藤', 5, 1234);
 INSERT INTO SNAME (KAISYA, MAIN, SUB, NM, VALUE1, VALUE2) VALUES
-    (1, 999, 32, '商品変更履歴', 1, 0), (1, 999, 48, 'ＪＡＮ頭', 20, 0), (1, 999, 275, '品番更新', 1, 1),
+    (1, 999, 32, '商品変更履歴', 1, 0), (1, 999, 83, 'ＪＡＮ頭', 20, 0), (1, 999, 275, '品番更新', 1, 1),
     (1, 60, 1, '課税', 0, 0);
 INSERT INTO SYSTM (KAISYA, HASU) VALUES (1, 0);
 DELETE FROM SYOHN WHERE KAISYA = 1;
