@@ -731,7 +731,7 @@ Partial Public Class ProductCsvImportForm
         End If
         '素原価2(税抜)
         If mXml画面定義.Xml素原価2 = vbNullString Then
-            pstrデータ = "Dummy,                素原価1(税抜),0002,116,00000,001,0000,0011,,"
+            pstrデータ = "Dummy,                素原価2(税抜),0002,118,00000,001,0000,0011,,"
             pSpritData = Split(pstrデータ, ",")
             Call sub各項目定義変換処理(pSpritData, 119)
         Else

@@ -83,6 +83,16 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub StartTakesTheBuiltInDefinitionOfAMissingEntry()
+        Using New ScreenDriver : End Using
+        Dim enc = Text.Encoding.GetEncoding("shift_jis")
+        File.WriteAllLines(ScreenDriver.DefinitionFile, File.ReadAllLines(ScreenDriver.DefinitionFile, enc).Where(Function(l) Not l.Contains("<Xml素原価2>")), enc)
+        Using New ScreenDriver(blnKeepDefinition:=True)
+            Assert.Equal({"素原価2(税抜)", "118"}, {gudt項目Data(119).strName.Trim(), CStr(gudt項目Data(119).intColam)})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StartGoesOnWhenTheDepartmentsCannotBeRead()
         Try
             Using s As New ScreenDriver(strSql:="ALTER TABLE BUMON RENAME TO BUMON_OFF;")
