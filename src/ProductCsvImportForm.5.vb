@@ -624,7 +624,7 @@ Partial Public Class ProductCsvImportForm
 					End If
 				Case 107
 					'発注数量
-					.mdecHALOT = CInt(Trim(strData))
+					.mdecHALOT = CDec(Trim(strData))
 				Case 108
 					'発注日付
 					.mintHATDATE = CInt(Trim(strData))
