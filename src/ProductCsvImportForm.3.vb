@@ -257,6 +257,7 @@ Partial Public Class ProductCsvImportForm
                 ' gintPrintType is set before the dialog opens: 1 preview, 2 A4, 3 PDF.
                 gintPrintType = 1   'PREVIEW
                 frmRpt.ShowDialog()
+                frmRpt.Dispose()
                 frmRpt = Nothing
 
             Case 6
@@ -272,6 +273,7 @@ Partial Public Class ProductCsvImportForm
                 CntFP.cntsubFP_Disp(5)
                 CntFP.Refresh()
                 frmRpt.ShowDialog()
+                frmRpt.Dispose()
                 frmRpt = Nothing
 
                 With gobjCommDB
@@ -293,12 +295,15 @@ Partial Public Class ProductCsvImportForm
                 CntFP.cntsubFP_Disp(5)
 
                 ' The report dialog opens only when subPDFFile_Out returns 0. Otherwise the form
-                ' is created but never shown.
+                ' is created, never shown, and released.
                 fncPRT = subPDFFile_Out()
                 If fncPRT = 0 Then
                     gintPrintType = 3   'PDF
                     frmRpt.ShowDialog()
+                    frmRpt.Dispose()
                     frmRpt = Nothing
+                Else
+                    frmRpt.Dispose()
                 End If
 
             Case 8

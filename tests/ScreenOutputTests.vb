@@ -41,14 +41,16 @@ Public Class ScreenOutputTests
     <Fact>
     Public Sub F5PreviewsTheRejectedRows()
         Dim frmPreview As Form = Nothing
+        Dim intPreviews As Integer = -1
         Using s = ReadWithError()
             s.Answer(Sub(f)
                          frmPreview = f
+                         intPreviews = f.Controls.OfType(Of PrintPreviewControl).Count()    ' while it is open: it is released after
                          f.Close()
                      End Sub)
             s.Press(5)
             Assert.IsType(Of mFrmRptPrint)(frmPreview)
-            Assert.Single(frmPreview.Controls.OfType(Of PrintPreviewControl))
+            Assert.Equal(1, intPreviews)
         End Using
     End Sub
 
