@@ -234,8 +234,7 @@ Partial Public Class ProductCsvImportForm
             With gFrm店舗選択
                 Dim intTENPO As Integer
                 ' gintTenpo is filled from index 1, and index 0 is never used. If stores exist but
-                ' none is ticked, gintTenpo_max stays 0 and processing still runs with an empty
-                ' store list.
+                ' none is ticked, gintTenpo_max stays 0 and the run is refused as with no stores.
                 gintTenpo_max = 0
                 Dim intI As Integer
                 For intI = 0 To .mintTenpo_Max - 1
@@ -247,6 +246,10 @@ Partial Public Class ProductCsvImportForm
                     End If
                 Next
             End With
+            If gintTenpo_max = 0 Then
+                MsgBox("対象店舗が設定されていません。")
+                Exit Sub
+            End If
             sub実行処理_Main()
 
         End If
