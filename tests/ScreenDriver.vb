@@ -46,6 +46,19 @@ Public Class ScreenDriver
         End Get
     End Property
 
+    ''' <summary>Starts once with the default definition, edits its entries (text → text) and starts again on it.</summary>
+    Public Shared Function Defined(ParamArray strEdits() As String) As ScreenDriver
+        Using New ScreenDriver : End Using
+        Dim enc = Text.Encoding.GetEncoding("shift_jis")
+        Dim strXml As String = File.ReadAllText(DefinitionFile, enc)
+        For i = 0 To strEdits.Length - 1 Step 2
+            Assert.Contains(strEdits(i), strXml)
+            strXml = strXml.Replace(strEdits(i), strEdits(i + 1))
+        Next
+        File.WriteAllText(DefinitionFile, strXml, enc)
+        Return New ScreenDriver(blnKeepDefinition:=True)
+    End Function
+
     ''' <summary>The next modal window is answered by this action.</summary>
     Public Sub Answer(ByVal act As Action(Of Form))
         mAnswers.Enqueue(act)

@@ -13,19 +13,6 @@ Public Class ScreenF12Tests
                                  27, decUKIN + 10, 28, decUKIN, 116, decSDKIN, 107, 1, 108, 12}.Concat(colValues).ToArray())
     End Function
 
-    ''' <summary>Starts once with the default definition, edits its entries (text → text) and starts again on it.</summary>
-    Private Shared Function Defined(ParamArray strEdits() As String) As ScreenDriver
-        Using New ScreenDriver : End Using
-        Dim enc = Text.Encoding.GetEncoding("shift_jis")
-        Dim strXml As String = File.ReadAllText(ScreenDriver.DefinitionFile, enc)
-        For i = 0 To strEdits.Length - 1 Step 2
-            Assert.Contains(strEdits(i), strXml)
-            strXml = strXml.Replace(strEdits(i), strEdits(i + 1))
-        Next
-        File.WriteAllText(ScreenDriver.DefinitionFile, strXml, enc)
-        Return New ScreenDriver(blnKeepDefinition:=True)
-    End Function
-
     ''' <summary>Ticks these stores (list positions) in the dialog that a click on 対象店舗 opens.</summary>
     Private Shared Sub ChooseStores(s As ScreenDriver, ParamArray intIdx() As Integer)
         s.Answer(Sub(f)
@@ -94,7 +81,7 @@ Public Class ScreenF12Tests
     <Fact>
     Public Sub F12TakesEachLinesStoreAndRecordsPartNumbers()
         ' 店舗 on, from column 25; 品番 not checked against the master.
-        Using s = Defined("店舗,0000,000", "店舗,0001,025", "品番,0001,049,00001", "品番,0001,049,00000")
+        Using s = ScreenDriver.Defined("店舗,0000,000", "店舗,0001,025", "品番,0001,049,00001", "品番,0001,049,00000")
             Stored(2, JAN2, "旧", 20, 2)
             Assert.False(s.Form.lblTenpo.Visible)
             Assert.Equal(Done & " 3 2 1 3 2", Run(s, Item(JAN1, "りんご", 10, "A-1", 100, 60, 25, 1), Item(JAN1, "りんご", 10, "A-1", 100, 60, 25, 2),
@@ -111,7 +98,7 @@ Public Class ScreenF12Tests
     <Fact>
     Public Sub F12TaxClassComesFromTheDepartmentForNewAndFromTheStoredProductForChanged()
         ' Each line's store; 売上税区分 and 売価(税込) not imported; option 999/227 (tax worked out on insert and update) on.
-        Using s = Defined("店舗,0000,000", "店舗,0001,025", "税(売上),0001", "税(売上),0000", "売価(税込),0001,027", "売価(税込),0000,027")
+        Using s = ScreenDriver.Defined("店舗,0000,000", "店舗,0001,025", "税(売上),0001", "税(売上),0000", "売価(税込),0001,027", "売価(税込),0000,027")
             gintAutoTaxInOut_In = 1 : gintAutoTaxInOut_Up = 1
             Stored(1, JAN2, "旧", 10, 2)
             ' Department 20 and the stored product are tax class 2 (no tax), department 10 is class 1 (10 %).

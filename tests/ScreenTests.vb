@@ -7,6 +7,22 @@ Public Class ScreenTests
         ScreenDriver.Row(1, "4901234567894", 3, "りんご", 7, 10, 104, 1, 27, 130, 28, 120, 30, 80),
         ScreenDriver.Row(1, "4902102072618", 3, "みかん", 7, 20, 104, 1, 28, 200)}
 
+    ''' <summary>The staff lookup: this code picked, ＯＫ.</summary>
+    Private Shared Function PickStaff(ByVal strCD As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of ListView)().First().Items.Cast(Of ListViewItem)().First(Function(x) x.Text = strCD).Selected = True
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
+               End Sub
+    End Function
+
+    ''' <summary>The password dialog: this password, ＯＫ.</summary>
+    Private Shared Function Password(ByVal strPass As String) As Action(Of Form)
+        Return Sub(f)
+                   f.Controls.OfType(Of TextBox)().First().Text = strPass
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
+               End Sub
+    End Function
+
     <Fact>
     Public Sub StartShowsHeaderAndKeysAndWritesDefaultDefinition()
         Using s As New ScreenDriver
@@ -65,14 +81,8 @@ Public Class ScreenTests
     Public Sub ShiftF1ChangesStaffOnlyWithTheRightPassword()
         Using s As New ScreenDriver
             For Each strPass In {"1", "1234"}
-                s.Answer(Sub(f)
-                             f.Controls.OfType(Of ListView)().First().Items.Cast(Of ListViewItem)().First(Function(x) x.Text = "2").Selected = True
-                             f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
-                         End Sub)
-                s.Answer(Sub(f)
-                             f.Controls.OfType(Of TextBox)().First().Text = strPass
-                             f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
-                         End Sub)
+                s.Answer(PickStaff("2"))
+                s.Answer(Password(strPass))
                 If strPass = "1" Then s.Answer(Sub(f) f.Close()) : s.Answer(Sub(f) f.Close()) ' the message, then the lookup again: cancelled
                 s.Press(13)
                 If strPass = "1" Then Assert.Equal({"1", "山田"}, {CStr(glngIni担当者), s.Form.CntHP.mcntHP_NAME(9)})
@@ -84,10 +94,7 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub StartTakesTheBuiltInDefinitionOfAMissingEntry()
-        Using New ScreenDriver : End Using
-        Dim enc = Text.Encoding.GetEncoding("shift_jis")
-        File.WriteAllLines(ScreenDriver.DefinitionFile, File.ReadAllLines(ScreenDriver.DefinitionFile, enc).Where(Function(l) Not l.Contains("<Xml素原価2>")), enc)
-        Using New ScreenDriver(blnKeepDefinition:=True)
+        Using ScreenDriver.Defined("<Xml素原価2>Dummy,              素原価2(税抜),0001,120,00000,001,0000,0011,,</Xml素原価2>", "")
             Assert.Equal({"素原価2(税抜)", "118"}, {gudt項目Data(119).strName.Trim(), CStr(gudt項目Data(119).intColam)})
         End Using
     End Sub
@@ -107,19 +114,11 @@ Public Class ScreenTests
     <Fact>
     Public Sub StartWithAnUnregisteredStaffAsksUntilAStaffIsAccepted()
         Dim strSettings = File.ReadAllText(TestDatabase.SettingsPath())
-        Dim pick = Function(strCD As String) Sub(f As Form)
-                                                 f.Controls.OfType(Of ListView)().First().Items.Cast(Of ListViewItem)().First(Function(x) x.Text = strCD).Selected = True
-                                                 f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
-                                             End Sub
         Dim cancel As Action(Of Form) = Sub(f) f.Close()
-        Dim wrongPassword As Action(Of Form) = Sub(f)
-                                                   f.Controls.OfType(Of TextBox)().First().Text = "1"
-                                                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "ＯＫ").PerformClick()
-                                               End Sub
         File.WriteAllText(TestDatabase.SettingsPath(), strSettings.Replace("<Xml担当者>00001<", "<Xml担当者>00099<"))
         Try
             ' Lookup cancelled; staff 2 with a wrong password, the message, lookup cancelled; staff 1.
-            Using s As New ScreenDriver(actStart:={cancel, pick("2"), wrongPassword, cancel, cancel, pick("1")})
+            Using s As New ScreenDriver(actStart:={cancel, PickStaff("2"), Password("1"), cancel, cancel, PickStaff("1")})
                 Assert.Equal({"1", "山田"}, {s.Form.CntHP.mcntHP_NAME(8), s.Form.CntHP.mcntHP_NAME(9)})
                 Assert.Equal(1L, glngIni担当者)
             End Using
