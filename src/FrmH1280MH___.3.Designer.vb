@@ -1,6 +1,3 @@
-Imports GrapeCity.ActiveReports.SectionReportModel
-Imports GrapeCity.ActiveReports.Document.Section
-
 Partial Class FrmH1280MH_変更
     Inherits System.Windows.Forms.Form
 

@@ -3,9 +3,6 @@ Option Explicit On
 
 Imports cntFkeyPanel
 Imports cntHaedPanel
-Imports GrapeCity.ActiveReports
-Imports GrapeCity.ActiveReports.Document
-Imports GrapeCity.ActiveReports.Export.Pdf
 Imports System.Data.OleDb
 Imports NnsTextBox
 Imports clsSYOHN配列

@@ -1,10 +1,3 @@
-Imports GrapeCity.ActiveReports
-Imports GrapeCity.ActiveReports.Export.Pdf
-Imports GrapeCity.ActiveReports.SectionReportModel
-Imports GrapeCity.ActiveReports.Document
-Imports GrapeCity.ActiveReports.Extensibility
-Imports GrapeCity.ActiveReports.Viewer.Win
-
 Partial Public Class ProductCsvImportForm
     Inherits System.Windows.Forms.Form
 

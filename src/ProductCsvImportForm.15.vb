@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports GrapeCity.ActiveReports
 
 
 Partial Public Class ProductCsvImportForm

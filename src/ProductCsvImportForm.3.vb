@@ -2,9 +2,6 @@ Option Strict Off
 Option Explicit On
 
 Imports System.Windows.Forms
-Imports GrapeCity.ActiveReports
-Imports GrapeCity.ActiveReports.Export.Pdf
-Imports GrapeCity.ActiveReports.SectionReportModel
 Imports System.Drawing.Printing
 
 Partial Public Class ProductCsvImportForm

@@ -5,7 +5,6 @@ Imports VB = Microsoft.VisualBasic
 Imports Oracle.DataAccess.Client
 Imports System.Data.OleDb
 Imports System.IO
-Imports GrapeCity.ActiveReports.Viewer.Win
 
 Partial Public Class ProductCsvImportForm
     Inherits System.Windows.Forms.Form

@@ -3,8 +3,6 @@ Option Explicit On
 
 Imports jp.co.Brirolio.Vbac.common
 Imports System.Runtime.CompilerServices
-Imports jp.co.Brirolio.Vbac.Form.Master
-Imports GrapeCity.ActiveReports
 
 Partial Public Class ProductCsvImportForm
 	Inherits System.Windows.Forms.Form

@@ -3,7 +3,6 @@ Imports System.Threading.Thread
 Imports Microsoft.VisualBasic.FileIO
 
 Imports Oracle.DataAccess.Client
-Imports GrapeCity.ActiveReports.Chart.Style
 Imports System.Xml.Serialization
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
