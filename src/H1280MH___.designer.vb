@@ -622,7 +622,7 @@ Partial Class FrmH1280MH_変更
         Me.lblM08.Location = New System.Drawing.Point(14, 291)
         Me.lblM08.Name = "lblM08"
         Me.lblM08.Size = New System.Drawing.Size(88, 16)
-        Me.lblM08.TabIndex = C_F確定
+        Me.lblM08.TabIndex = 12
         Me.lblM08.Tag = "0"
         Me.lblM08.Text = "名称 :"
         Me.lblM08.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -854,7 +854,7 @@ Partial Class FrmH1280MH_変更
         Me.Label26.ForeColor = System.Drawing.Color.Blue
         Me.Label26.Location = New System.Drawing.Point(94, 135)
         Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label26.Size = New System.Drawing.Size(32, 12)
         Me.Label26.TabIndex = 40
         Me.Label26.Tag = "0"
         Me.Label26.Text = "対象"
@@ -868,7 +868,7 @@ Partial Class FrmH1280MH_変更
         Me.Label23.ForeColor = System.Drawing.Color.Blue
         Me.Label23.Location = New System.Drawing.Point(126, 135)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label23.Size = New System.Drawing.Size(32, 12)
         Me.Label23.TabIndex = 41
         Me.Label23.Tag = "0"
         Me.Label23.Text = "列"
@@ -882,7 +882,7 @@ Partial Class FrmH1280MH_変更
         Me.Label24.ForeColor = System.Drawing.Color.Blue
         Me.Label24.Location = New System.Drawing.Point(160, 135)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label24.Size = New System.Drawing.Size(52, 12)
         Me.Label24.TabIndex = 42
         Me.Label24.Tag = "0"
         Me.Label24.Text = "ＭＦﾁｪｯｸ"
@@ -896,7 +896,7 @@ Partial Class FrmH1280MH_変更
         Me.Label25.ForeColor = System.Drawing.Color.Blue
         Me.Label25.Location = New System.Drawing.Point(344, 135)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label25.Size = New System.Drawing.Size(52, 12)
         Me.Label25.TabIndex = 49
         Me.Label25.Tag = "0"
         Me.Label25.Text = "ＭＦﾁｪｯｸ"
@@ -910,7 +910,7 @@ Partial Class FrmH1280MH_変更
         Me.Label27.ForeColor = System.Drawing.Color.Blue
         Me.Label27.Location = New System.Drawing.Point(304, 135)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(36, C_F確定)
+        Me.Label27.Size = New System.Drawing.Size(36, 12)
         Me.Label27.TabIndex = 48
         Me.Label27.Tag = "0"
         Me.Label27.Text = "列"
@@ -924,7 +924,7 @@ Partial Class FrmH1280MH_変更
         Me.Label28.ForeColor = System.Drawing.Color.Blue
         Me.Label28.Location = New System.Drawing.Point(270, 135)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label28.Size = New System.Drawing.Size(32, 12)
         Me.Label28.TabIndex = 47
         Me.Label28.Tag = "0"
         Me.Label28.Text = "対象"
@@ -972,7 +972,7 @@ Partial Class FrmH1280MH_変更
         Me.Label30.ForeColor = System.Drawing.Color.Blue
         Me.Label30.Location = New System.Drawing.Point(742, 135)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label30.Size = New System.Drawing.Size(52, 12)
         Me.Label30.TabIndex = 56
         Me.Label30.Text = "ＭＦﾁｪｯｸ"
         Me.Label30.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -985,7 +985,7 @@ Partial Class FrmH1280MH_変更
         Me.Label31.ForeColor = System.Drawing.Color.Blue
         Me.Label31.Location = New System.Drawing.Point(706, 135)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label31.Size = New System.Drawing.Size(32, 12)
         Me.Label31.TabIndex = 55
         Me.Label31.Text = "列"
         Me.Label31.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -998,7 +998,7 @@ Partial Class FrmH1280MH_変更
         Me.Label32.ForeColor = System.Drawing.Color.Blue
         Me.Label32.Location = New System.Drawing.Point(668, 135)
         Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label32.Size = New System.Drawing.Size(32, 12)
         Me.Label32.TabIndex = 54
         Me.Label32.Text = "対象"
         Me.Label32.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1045,7 +1045,7 @@ Partial Class FrmH1280MH_変更
         Me.Label34.ForeColor = System.Drawing.Color.Blue
         Me.Label34.Location = New System.Drawing.Point(540, 135)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(52, C_F確定)
+        Me.Label34.Size = New System.Drawing.Size(52, 12)
         Me.Label34.TabIndex = 63
         Me.Label34.Tag = "0"
         Me.Label34.Text = "ＭＦﾁｪｯｸ"
@@ -1059,7 +1059,7 @@ Partial Class FrmH1280MH_変更
         Me.Label35.ForeColor = System.Drawing.Color.Blue
         Me.Label35.Location = New System.Drawing.Point(500, 135)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(38, C_F確定)
+        Me.Label35.Size = New System.Drawing.Size(38, 12)
         Me.Label35.TabIndex = 62
         Me.Label35.Tag = "0"
         Me.Label35.Text = "列"
@@ -1073,7 +1073,7 @@ Partial Class FrmH1280MH_変更
         Me.Label36.ForeColor = System.Drawing.Color.Blue
         Me.Label36.Location = New System.Drawing.Point(468, 135)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(32, C_F確定)
+        Me.Label36.Size = New System.Drawing.Size(32, 12)
         Me.Label36.TabIndex = 61
         Me.Label36.Tag = "0"
         Me.Label36.Text = "対象"
