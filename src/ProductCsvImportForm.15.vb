@@ -7,8 +7,6 @@ Partial Public Class ProductCsvImportForm
 
     '画面内で使用する定数・ws-定数
 
-    Friend WithEvents lblTiTle As System.Windows.Forms.Label
-
     ''' <summary>
     ''' Every setting is held as a String, so numeric flags such as the 1/0 settings noted below
     ''' arrive as text.
@@ -302,7 +300,7 @@ Partial Public Class ProductCsvImportForm
 
     End Sub
 
-    Private Function subPDFFile_Out() As Integer
+    Private Function FncPDFFile_Out() As Integer
 
         Dim intRtn As Integer
 
@@ -376,7 +374,7 @@ Partial Public Class ProductCsvImportForm
             Me.lblTenpo.Visible = False
             Me.lblTenpoNM.Visible = False
         End If
-        TitleLabel.Text = Trim(gstrH1280MHTitle)
+        lblTitle.Text = Trim(gstrH1280MHTitle)
 
         If gint1LineFlag = 1 Then
             ' An empty gstr種別 gives the message without the type name.

@@ -11,7 +11,7 @@ Partial Class ProductCsvImportForm
         Me.CntHP = New cntHaedPanel.cntHeadPanel()
         Me.lbl処理区分 = New System.Windows.Forms.Label()
         Me.txtCSV_File = New System.Windows.Forms.TextBox()
-        Me.TitleLabel = New System.Windows.Forms.Label()
+        Me.lblTitle = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -84,16 +84,16 @@ Partial Class ProductCsvImportForm
         Me.txtCSV_File.Size = New System.Drawing.Size(896, 26)
         Me.txtCSV_File.TabIndex = 1
         '
-        'TitleLabel
+        'lblTitle
         '
-        Me.TitleLabel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.TitleLabel.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.TitleLabel.ForeColor = System.Drawing.Color.Blue
-        Me.TitleLabel.Location = New System.Drawing.Point(176, 148)
-        Me.TitleLabel.Name = "TitleLabel"
-        Me.TitleLabel.Size = New System.Drawing.Size(480, 28)
-        Me.TitleLabel.TabIndex = 2
-        Me.TitleLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblTitle.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblTitle.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.lblTitle.ForeColor = System.Drawing.Color.Blue
+        Me.lblTitle.Location = New System.Drawing.Point(176, 148)
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Size = New System.Drawing.Size(480, 28)
+        Me.lblTitle.TabIndex = 2
+        Me.lblTitle.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label2
         '
@@ -409,7 +409,7 @@ Partial Class ProductCsvImportForm
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.TitleLabel)
+        Me.Controls.Add(Me.lblTitle)
         Me.Controls.Add(Me.txtCSV_File)
         Me.Controls.Add(Me.lbl処理区分)
         Me.Controls.Add(Me.CntHP)
@@ -432,7 +432,7 @@ Partial Class ProductCsvImportForm
     Friend WithEvents CntHP As cntHaedPanel.cntHeadPanel
     Friend WithEvents lbl処理区分 As System.Windows.Forms.Label
     Friend WithEvents txtCSV_File As System.Windows.Forms.TextBox
-    Friend WithEvents TitleLabel As System.Windows.Forms.Label
+    Friend WithEvents lblTitle As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
 End Class

@@ -21,8 +21,6 @@ Partial Public Class ProductCsvImportForm
     Friend WithEvents lbl種別 As System.Windows.Forms.Label
     Friend WithEvents lblヘッド As System.Windows.Forms.Label
     Friend WithEvents lblRead_Co As System.Windows.Forms.Label
-    Friend WithEvents OkCountLabel As System.Windows.Forms.Label
-    Friend WithEvents NgCountLabel As System.Windows.Forms.Label
     Friend WithEvents lblSyori_Co As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label

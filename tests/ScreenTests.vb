@@ -33,7 +33,7 @@ Public Class ScreenTests
             Assert.True(s.Key(11) AndAlso s.Key(9) AndAlso s.Key(1))
             Assert.False(s.Key(10) OrElse s.Key(12) OrElse s.Key(5))
             Assert.True(File.Exists(ScreenDriver.DefinitionFile))
-            Assert.Equal("商品ＣＳＶ取込オリジナル", s.Form.TitleLabel.Text)
+            Assert.Equal("商品ＣＳＶ取込オリジナル", s.Form.lblTitle.Text)
             Assert.Equal(20, gintJAN_Head)      ' option 999/83
         End Using
     End Sub
