@@ -235,8 +235,6 @@ Partial Public Class ProductCsvImportForm
     '　機能：ファンクションキーが押された
     '********************************************************************************
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
-        Dim fncPRT As Integer
-
         Dim frmRpt As mFrmRptPrint
 
         '#################################################################################################################
@@ -291,10 +289,9 @@ Partial Public Class ProductCsvImportForm
                 End With
                 CntFP.cntsubFP_Disp(5)
 
-                ' The report dialog opens only when subPDFFile_Out returns 0. Otherwise the form
+                ' The report dialog opens only when FncPDFFile_Out returns 0. Otherwise the form
                 ' is created, never shown, and released.
-                fncPRT = subPDFFile_Out()
-                If fncPRT = 0 Then
+                If FncPDFFile_Out() = 0 Then
                     gintPrintType = 3   'PDF
                     frmRpt.ShowDialog()
                     frmRpt.Dispose()
@@ -309,10 +306,10 @@ Partial Public Class ProductCsvImportForm
                 '－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－
             Case 9  '定義確認
                 ' Read-only view. Unlike F21, no definition fields are copied into this form.
-                Dim newFrm變更 As New FrmH1280MH_変更
-                newFrm變更.gblnRead_only = True
-                newFrm變更.ShowDialog()
-                newFrm變更 = Nothing
+                Dim newFrm変更 As New FrmH1280MH_変更
+                newFrm変更.gblnRead_only = True
+                newFrm変更.ShowDialog()
+                newFrm変更 = Nothing
 
                 CntFP.cntsubFP_Disp(1)
 
@@ -324,7 +321,7 @@ Partial Public Class ProductCsvImportForm
                 Else
                     txtCSV_File.Text = gstrCSV_File_Name
                     ' "#,##0" groups thousands, so 12345 shows as "12,345".
-                    lblRead_Co.Text = Format(gstrCSV_File_Co, "#,##0")
+                    lblRead_Co.Text = Format(gintCSV_File_Co, "#,##0")
 
                     Fkey(1) = True      '終了
                     Fkey(3) = True      'T[中止]
@@ -410,136 +407,136 @@ Partial Public Class ProductCsvImportForm
 
                 ' Each definition field is copied one by one. A field added to XmlData must also
                 ' be added here, or the edit form will not receive it.
-                Dim newFrm變更 As New FrmH1280MH_変更
-                newFrm變更.hXml画面定義.Xml名称 = mXml画面定義.Xml名称
-                newFrm變更.hXml画面定義.Xmlタイトル = mXml画面定義.Xmlタイトル
-                newFrm變更.hXml画面定義.Xml種別 = mXml画面定義.Xml種別
-                newFrm變更.hXml画面定義.Xmlヘダー = mXml画面定義.Xmlヘダー
-                newFrm變更.hXml画面定義.Xml店舗 = mXml画面定義.Xml店舗
-                newFrm變更.hXml画面定義.Xml商品 = mXml画面定義.Xml商品
-                newFrm變更.hXml画面定義.Xmlサブ = mXml画面定義.Xmlサブ
-                newFrm變更.hXml画面定義.Xml漢字 = mXml画面定義.Xml漢字
-                newFrm變更.hXml画面定義.Xmlカナ = mXml画面定義.Xmlカナ
-                newFrm變更.hXml画面定義.Xml規格 = mXml画面定義.Xml規格
-                newFrm變更.hXml画面定義.Xml部門 = mXml画面定義.Xml部門
-                newFrm變更.hXml画面定義.Xmlメーカー = mXml画面定義.Xmlメーカー
-                newFrm變更.hXml画面定義.Xmlクラス = mXml画面定義.Xmlクラス
-                newFrm變更.hXml画面定義.Xmlレポ = mXml画面定義.Xmlレポ
-                newFrm變更.hXml画面定義.Xml品番 = mXml画面定義.Xml品番
-                newFrm變更.hXml画面定義.Xmlカラー = mXml画面定義.Xmlカラー
-                newFrm變更.hXml画面定義.Xmlサイズ = mXml画面定義.Xmlサイズ
-                newFrm變更.hXml画面定義.Xml税売上 = mXml画面定義.Xml税売上
-                newFrm變更.hXml画面定義.Xml税仕入 = mXml画面定義.Xml税仕入
-                newFrm變更.hXml画面定義.Xml委託 = mXml画面定義.Xml委託
-                newFrm變更.hXml画面定義.Xmlセット = mXml画面定義.Xmlセット
-                newFrm變更.hXml画面定義.Xml値引1 = mXml画面定義.Xml値引1
-                newFrm變更.hXml画面定義.Xml値引2 = mXml画面定義.Xml値引2
-                newFrm變更.hXml画面定義.Xmlポイント = mXml画面定義.Xmlポイント
-                newFrm變更.hXml画面定義.Xmlミックス = mXml画面定義.Xmlミックス
-                newFrm變更.hXml画面定義.Xml棚番 = mXml画面定義.Xml棚番
-                newFrm變更.hXml画面定義.Xml担当者 = mXml画面定義.Xml担当者
-                newFrm變更.hXml画面定義.Xml酒級 = mXml画面定義.Xml酒級
-                newFrm變更.hXml画面定義.Xml度数 = mXml画面定義.Xml度数
-                newFrm變更.hXml画面定義.Xml容量 = mXml画面定義.Xml容量
-                newFrm變更.hXml画面定義.Xml入り数 = mXml画面定義.Xml入り数
-                newFrm變更.hXml画面定義.Xml単位 = mXml画面定義.Xml単位
-                newFrm變更.hXml画面定義.Xml定価 = mXml画面定義.Xml定価
-                newFrm變更.hXml画面定義.Xml移動平均 = mXml画面定義.Xml移動平均
-                newFrm變更.hXml画面定義.Xml仕入先 = mXml画面定義.Xml仕入先
-                newFrm變更.hXml画面定義.Xml売価込 = mXml画面定義.Xml売価込
-                newFrm變更.hXml画面定義.Xml売価 = mXml画面定義.Xml売価
-                newFrm變更.hXml画面定義.Xml原価込 = mXml画面定義.Xml原価込
-                newFrm變更.hXml画面定義.Xml原価 = mXml画面定義.Xml原価
-                newFrm變更.hXml画面定義.Xml特売価込 = mXml画面定義.Xml特売価込
-                newFrm變更.hXml画面定義.Xml特売価 = mXml画面定義.Xml特売価
-                newFrm變更.hXml画面定義.Xml特原価込 = mXml画面定義.Xml特原価込
-                newFrm變更.hXml画面定義.Xml特原価 = mXml画面定義.Xml特原価
-                newFrm變更.hXml画面定義.Xml仕入先1 = mXml画面定義.Xml仕入先1
-                newFrm變更.hXml画面定義.Xml売価1込 = mXml画面定義.Xml売価1込
-                newFrm變更.hXml画面定義.Xml売価1 = mXml画面定義.Xml売価1
-                newFrm變更.hXml画面定義.Xml原価1込 = mXml画面定義.Xml原価1込
-                newFrm變更.hXml画面定義.Xml原価1 = mXml画面定義.Xml原価1
-                newFrm變更.hXml画面定義.Xml仕入先2 = mXml画面定義.Xml仕入先2
-                newFrm變更.hXml画面定義.Xml売価2込 = mXml画面定義.Xml売価2込
-                newFrm變更.hXml画面定義.Xml売価2 = mXml画面定義.Xml売価2
-                newFrm變更.hXml画面定義.Xml原価2込 = mXml画面定義.Xml原価2込
-                newFrm變更.hXml画面定義.Xml原価2 = mXml画面定義.Xml原価2
-                newFrm變更.hXml画面定義.Xml顧客単価1 = mXml画面定義.Xml顧客単価1
-                newFrm變更.hXml画面定義.Xml顧客単価2 = mXml画面定義.Xml顧客単価2
-                newFrm變更.hXml画面定義.Xml顧客単価3 = mXml画面定義.Xml顧客単価3
-                newFrm變更.hXml画面定義.Xml最終売上 = mXml画面定義.Xml最終売上
-                newFrm變更.hXml画面定義.Xml最初仕入 = mXml画面定義.Xml最初仕入
-                newFrm變更.hXml画面定義.Xml最終仕入 = mXml画面定義.Xml最終仕入
-                newFrm變更.hXml画面定義.Xmlカラー番 = mXml画面定義.Xmlカラー番
-                newFrm變更.hXml画面定義.Xmlサイズ番 = mXml画面定義.Xmlサイズ番
-                newFrm變更.hXml画面定義.Xml季節 = mXml画面定義.Xml季節
-                newFrm變更.hXml画面定義.Xml原価金額 = mXml画面定義.Xml原価金額
-                newFrm變更.hXml画面定義.Xmlプレス = mXml画面定義.Xmlプレス
-                newFrm變更.hXml画面定義.Xml企画1 = mXml画面定義.Xml企画1
-                newFrm變更.hXml画面定義.Xml企画2 = mXml画面定義.Xml企画2
-                newFrm變更.hXml画面定義.Xml企画3 = mXml画面定義.Xml企画3
-                newFrm變更.hXml画面定義.Xml企画4 = mXml画面定義.Xml企画4
-                newFrm變更.hXml画面定義.Xml企画5 = mXml画面定義.Xml企画5
-                newFrm變更.hXml画面定義.Xml企画6 = mXml画面定義.Xml企画6
-                newFrm變更.hXml画面定義.Xml品番1 = mXml画面定義.Xml品番1
-                newFrm變更.hXml画面定義.Xml品番2 = mXml画面定義.Xml品番2
-                newFrm變更.hXml画面定義.Xml在庫数量 = mXml画面定義.Xml在庫数量
-                newFrm變更.hXml画面定義.Xml在庫下代 = mXml画面定義.Xml在庫下代
-                newFrm變更.hXml画面定義.Xml在庫上代 = mXml画面定義.Xml在庫上代
-                newFrm變更.hXml画面定義.Xml自由1 = mXml画面定義.Xml自由1
-                newFrm變更.hXml画面定義.Xml緊急登録 = mXml画面定義.Xml緊急登録
-                newFrm變更.hXml画面定義.Xml決済日付 = mXml画面定義.Xml決済日付
-                newFrm變更.hXml画面定義.Xml顧客売価1 = mXml画面定義.Xml顧客売価1
-                newFrm變更.hXml画面定義.Xml顧客売価2 = mXml画面定義.Xml顧客売価2
-                newFrm變更.hXml画面定義.Xml顧客売価3 = mXml画面定義.Xml顧客売価3
-                newFrm變更.hXml画面定義.Xml顧客売価4 = mXml画面定義.Xml顧客売価4
-                newFrm變更.hXml画面定義.Xml顧客売価5 = mXml画面定義.Xml顧客売価5
-                newFrm變更.hXml画面定義.Xml顧客売価6 = mXml画面定義.Xml顧客売価6
-                newFrm變更.hXml画面定義.Xml顧客売価7 = mXml画面定義.Xml顧客売価7
-                newFrm變更.hXml画面定義.Xml顧客売価8 = mXml画面定義.Xml顧客売価8
-                newFrm變更.hXml画面定義.Xml顧客売価9 = mXml画面定義.Xml顧客売価9
-                newFrm變更.hXml画面定義.Xml顧客売価10 = mXml画面定義.Xml顧客売価10
-                newFrm變更.hXml画面定義.Xml顧客売価1S = mXml画面定義.Xml顧客売価1S
-                newFrm變更.hXml画面定義.Xml顧客売価2S = mXml画面定義.Xml顧客売価2S
-                newFrm變更.hXml画面定義.Xml顧客売価3S = mXml画面定義.Xml顧客売価3S
-                newFrm變更.hXml画面定義.Xml顧客売価4S = mXml画面定義.Xml顧客売価4S
-                newFrm變更.hXml画面定義.Xml顧客売価5S = mXml画面定義.Xml顧客売価5S
-                newFrm變更.hXml画面定義.Xml顧客売価6S = mXml画面定義.Xml顧客売価6S
-                newFrm變更.hXml画面定義.Xml顧客売価7S = mXml画面定義.Xml顧客売価7S
-                newFrm變更.hXml画面定義.Xml顧客売価8S = mXml画面定義.Xml顧客売価8S
-                newFrm變更.hXml画面定義.Xml顧客売価9S = mXml画面定義.Xml顧客売価9S
-                newFrm變更.hXml画面定義.Xml顧客売価10S = mXml画面定義.Xml顧客売価10S
-                newFrm變更.hXml画面定義.Xml発売日 = mXml画面定義.Xml発売日
-                newFrm變更.hXml画面定義.Xml締切日 = mXml画面定義.Xml締切日
-                newFrm變更.hXml画面定義.Xmlメモ = mXml画面定義.Xmlメモ
-                newFrm變更.hXml画面定義.Xml売上値引率 = mXml画面定義.Xml売上値引率
-                newFrm變更.hXml画面定義.Xml最小発注数 = mXml画面定義.Xml最小発注数                'H26/06/04
-                newFrm變更.hXml画面定義.Xml最大発注数 = mXml画面定義.Xml最大発注数                'H26/06/04
-                newFrm變更.hXml画面定義.Xml画像ファイル名 = mXml画面定義.Xml画像ファイル名            'H27/02/15
-                newFrm變更.hXml画面定義.Xml免税区分 = mXml画面定義.Xml免税区分                      'H27/02/26
-                newFrm變更.hXml画面定義.Xml付与ポイント = mXml画面定義.Xml付与ポイント              'H27/06/23
-                newFrm變更.hXml画面定義.Xml発注区分 = mXml画面定義.Xml発注区分
-                newFrm變更.hXml画面定義.Xml発注単位 = mXml画面定義.Xml発注単位
-                newFrm變更.hXml画面定義.Xml発注停止 = mXml画面定義.Xml発注停止
-                newFrm變更.hXml画面定義.Xml発注点 = mXml画面定義.Xml発注点
-                newFrm變更.hXml画面定義.Xml適正在庫 = mXml画面定義.Xml適正在庫
-                newFrm變更.hXml画面定義.Xmlパーセント歩積み = mXml画面定義.Xmlパーセント歩積み          'H27/12/02
-                newFrm變更.hXml画面定義.Xml金額歩積み = mXml画面定義.Xml金額歩積み                  'H27/12/02
-                newFrm變更.hXml画面定義.Xml歩積みフラグ = mXml画面定義.Xml歩積みフラグ              'H27/12/02
-                newFrm變更.hXml画面定義.Xml素原価込 = mXml画面定義.Xml素原価込                      'H27/12/02
-                newFrm變更.hXml画面定義.Xml素原価 = mXml画面定義.Xml素原価                          'H27/12/02
-                newFrm變更.hXml画面定義.Xml素原価1込 = mXml画面定義.Xml素原価1込                      'H27/12/02
-                newFrm變更.hXml画面定義.Xml素原価1 = mXml画面定義.Xml素原価1                          'H27/12/02
-                newFrm變更.hXml画面定義.Xml素原価2込 = mXml画面定義.Xml素原価2込                      'H27/12/02
-                newFrm變更.hXml画面定義.Xml素原価2 = mXml画面定義.Xml素原価2                          'H27/12/02
-                newFrm變更.hXml画面定義.Xml特素原価込 = mXml画面定義.Xml特素原価込                      'H27/12/02
-                newFrm變更.hXml画面定義.Xml特素原価 = mXml画面定義.Xml特素原価                          'H27/12/02
-                newFrm變更.hXml画面定義.Xml帳票ヘッダーA = mXml画面定義.Xml帳票ヘッダーA
-                newFrm變更.hXml画面定義.Xmlプリンター = mXml画面定義.Xmlプリンター
-                newFrm變更.gblnRead_only = False
-                newFrm變更.ShowDialog()
+                Dim newFrm変更 As New FrmH1280MH_変更
+                newFrm変更.hXml画面定義.Xml名称 = mXml画面定義.Xml名称
+                newFrm変更.hXml画面定義.Xmlタイトル = mXml画面定義.Xmlタイトル
+                newFrm変更.hXml画面定義.Xml種別 = mXml画面定義.Xml種別
+                newFrm変更.hXml画面定義.Xmlヘダー = mXml画面定義.Xmlヘダー
+                newFrm変更.hXml画面定義.Xml店舗 = mXml画面定義.Xml店舗
+                newFrm変更.hXml画面定義.Xml商品 = mXml画面定義.Xml商品
+                newFrm変更.hXml画面定義.Xmlサブ = mXml画面定義.Xmlサブ
+                newFrm変更.hXml画面定義.Xml漢字 = mXml画面定義.Xml漢字
+                newFrm変更.hXml画面定義.Xmlカナ = mXml画面定義.Xmlカナ
+                newFrm変更.hXml画面定義.Xml規格 = mXml画面定義.Xml規格
+                newFrm変更.hXml画面定義.Xml部門 = mXml画面定義.Xml部門
+                newFrm変更.hXml画面定義.Xmlメーカー = mXml画面定義.Xmlメーカー
+                newFrm変更.hXml画面定義.Xmlクラス = mXml画面定義.Xmlクラス
+                newFrm変更.hXml画面定義.Xmlレポ = mXml画面定義.Xmlレポ
+                newFrm変更.hXml画面定義.Xml品番 = mXml画面定義.Xml品番
+                newFrm変更.hXml画面定義.Xmlカラー = mXml画面定義.Xmlカラー
+                newFrm変更.hXml画面定義.Xmlサイズ = mXml画面定義.Xmlサイズ
+                newFrm変更.hXml画面定義.Xml税売上 = mXml画面定義.Xml税売上
+                newFrm変更.hXml画面定義.Xml税仕入 = mXml画面定義.Xml税仕入
+                newFrm変更.hXml画面定義.Xml委託 = mXml画面定義.Xml委託
+                newFrm変更.hXml画面定義.Xmlセット = mXml画面定義.Xmlセット
+                newFrm変更.hXml画面定義.Xml値引1 = mXml画面定義.Xml値引1
+                newFrm変更.hXml画面定義.Xml値引2 = mXml画面定義.Xml値引2
+                newFrm変更.hXml画面定義.Xmlポイント = mXml画面定義.Xmlポイント
+                newFrm変更.hXml画面定義.Xmlミックス = mXml画面定義.Xmlミックス
+                newFrm変更.hXml画面定義.Xml棚番 = mXml画面定義.Xml棚番
+                newFrm変更.hXml画面定義.Xml担当者 = mXml画面定義.Xml担当者
+                newFrm変更.hXml画面定義.Xml酒級 = mXml画面定義.Xml酒級
+                newFrm変更.hXml画面定義.Xml度数 = mXml画面定義.Xml度数
+                newFrm変更.hXml画面定義.Xml容量 = mXml画面定義.Xml容量
+                newFrm変更.hXml画面定義.Xml入り数 = mXml画面定義.Xml入り数
+                newFrm変更.hXml画面定義.Xml単位 = mXml画面定義.Xml単位
+                newFrm変更.hXml画面定義.Xml定価 = mXml画面定義.Xml定価
+                newFrm変更.hXml画面定義.Xml移動平均 = mXml画面定義.Xml移動平均
+                newFrm変更.hXml画面定義.Xml仕入先 = mXml画面定義.Xml仕入先
+                newFrm変更.hXml画面定義.Xml売価込 = mXml画面定義.Xml売価込
+                newFrm変更.hXml画面定義.Xml売価 = mXml画面定義.Xml売価
+                newFrm変更.hXml画面定義.Xml原価込 = mXml画面定義.Xml原価込
+                newFrm変更.hXml画面定義.Xml原価 = mXml画面定義.Xml原価
+                newFrm変更.hXml画面定義.Xml特売価込 = mXml画面定義.Xml特売価込
+                newFrm変更.hXml画面定義.Xml特売価 = mXml画面定義.Xml特売価
+                newFrm変更.hXml画面定義.Xml特原価込 = mXml画面定義.Xml特原価込
+                newFrm変更.hXml画面定義.Xml特原価 = mXml画面定義.Xml特原価
+                newFrm変更.hXml画面定義.Xml仕入先1 = mXml画面定義.Xml仕入先1
+                newFrm変更.hXml画面定義.Xml売価1込 = mXml画面定義.Xml売価1込
+                newFrm変更.hXml画面定義.Xml売価1 = mXml画面定義.Xml売価1
+                newFrm変更.hXml画面定義.Xml原価1込 = mXml画面定義.Xml原価1込
+                newFrm変更.hXml画面定義.Xml原価1 = mXml画面定義.Xml原価1
+                newFrm変更.hXml画面定義.Xml仕入先2 = mXml画面定義.Xml仕入先2
+                newFrm変更.hXml画面定義.Xml売価2込 = mXml画面定義.Xml売価2込
+                newFrm変更.hXml画面定義.Xml売価2 = mXml画面定義.Xml売価2
+                newFrm変更.hXml画面定義.Xml原価2込 = mXml画面定義.Xml原価2込
+                newFrm変更.hXml画面定義.Xml原価2 = mXml画面定義.Xml原価2
+                newFrm変更.hXml画面定義.Xml顧客単価1 = mXml画面定義.Xml顧客単価1
+                newFrm変更.hXml画面定義.Xml顧客単価2 = mXml画面定義.Xml顧客単価2
+                newFrm変更.hXml画面定義.Xml顧客単価3 = mXml画面定義.Xml顧客単価3
+                newFrm変更.hXml画面定義.Xml最終売上 = mXml画面定義.Xml最終売上
+                newFrm変更.hXml画面定義.Xml最初仕入 = mXml画面定義.Xml最初仕入
+                newFrm変更.hXml画面定義.Xml最終仕入 = mXml画面定義.Xml最終仕入
+                newFrm変更.hXml画面定義.Xmlカラー番 = mXml画面定義.Xmlカラー番
+                newFrm変更.hXml画面定義.Xmlサイズ番 = mXml画面定義.Xmlサイズ番
+                newFrm変更.hXml画面定義.Xml季節 = mXml画面定義.Xml季節
+                newFrm変更.hXml画面定義.Xml原価金額 = mXml画面定義.Xml原価金額
+                newFrm変更.hXml画面定義.Xmlプレス = mXml画面定義.Xmlプレス
+                newFrm変更.hXml画面定義.Xml企画1 = mXml画面定義.Xml企画1
+                newFrm変更.hXml画面定義.Xml企画2 = mXml画面定義.Xml企画2
+                newFrm変更.hXml画面定義.Xml企画3 = mXml画面定義.Xml企画3
+                newFrm変更.hXml画面定義.Xml企画4 = mXml画面定義.Xml企画4
+                newFrm変更.hXml画面定義.Xml企画5 = mXml画面定義.Xml企画5
+                newFrm変更.hXml画面定義.Xml企画6 = mXml画面定義.Xml企画6
+                newFrm変更.hXml画面定義.Xml品番1 = mXml画面定義.Xml品番1
+                newFrm変更.hXml画面定義.Xml品番2 = mXml画面定義.Xml品番2
+                newFrm変更.hXml画面定義.Xml在庫数量 = mXml画面定義.Xml在庫数量
+                newFrm変更.hXml画面定義.Xml在庫下代 = mXml画面定義.Xml在庫下代
+                newFrm変更.hXml画面定義.Xml在庫上代 = mXml画面定義.Xml在庫上代
+                newFrm変更.hXml画面定義.Xml自由1 = mXml画面定義.Xml自由1
+                newFrm変更.hXml画面定義.Xml緊急登録 = mXml画面定義.Xml緊急登録
+                newFrm変更.hXml画面定義.Xml決済日付 = mXml画面定義.Xml決済日付
+                newFrm変更.hXml画面定義.Xml顧客売価1 = mXml画面定義.Xml顧客売価1
+                newFrm変更.hXml画面定義.Xml顧客売価2 = mXml画面定義.Xml顧客売価2
+                newFrm変更.hXml画面定義.Xml顧客売価3 = mXml画面定義.Xml顧客売価3
+                newFrm変更.hXml画面定義.Xml顧客売価4 = mXml画面定義.Xml顧客売価4
+                newFrm変更.hXml画面定義.Xml顧客売価5 = mXml画面定義.Xml顧客売価5
+                newFrm変更.hXml画面定義.Xml顧客売価6 = mXml画面定義.Xml顧客売価6
+                newFrm変更.hXml画面定義.Xml顧客売価7 = mXml画面定義.Xml顧客売価7
+                newFrm変更.hXml画面定義.Xml顧客売価8 = mXml画面定義.Xml顧客売価8
+                newFrm変更.hXml画面定義.Xml顧客売価9 = mXml画面定義.Xml顧客売価9
+                newFrm変更.hXml画面定義.Xml顧客売価10 = mXml画面定義.Xml顧客売価10
+                newFrm変更.hXml画面定義.Xml顧客売価1S = mXml画面定義.Xml顧客売価1S
+                newFrm変更.hXml画面定義.Xml顧客売価2S = mXml画面定義.Xml顧客売価2S
+                newFrm変更.hXml画面定義.Xml顧客売価3S = mXml画面定義.Xml顧客売価3S
+                newFrm変更.hXml画面定義.Xml顧客売価4S = mXml画面定義.Xml顧客売価4S
+                newFrm変更.hXml画面定義.Xml顧客売価5S = mXml画面定義.Xml顧客売価5S
+                newFrm変更.hXml画面定義.Xml顧客売価6S = mXml画面定義.Xml顧客売価6S
+                newFrm変更.hXml画面定義.Xml顧客売価7S = mXml画面定義.Xml顧客売価7S
+                newFrm変更.hXml画面定義.Xml顧客売価8S = mXml画面定義.Xml顧客売価8S
+                newFrm変更.hXml画面定義.Xml顧客売価9S = mXml画面定義.Xml顧客売価9S
+                newFrm変更.hXml画面定義.Xml顧客売価10S = mXml画面定義.Xml顧客売価10S
+                newFrm変更.hXml画面定義.Xml発売日 = mXml画面定義.Xml発売日
+                newFrm変更.hXml画面定義.Xml締切日 = mXml画面定義.Xml締切日
+                newFrm変更.hXml画面定義.Xmlメモ = mXml画面定義.Xmlメモ
+                newFrm変更.hXml画面定義.Xml売上値引率 = mXml画面定義.Xml売上値引率
+                newFrm変更.hXml画面定義.Xml最小発注数 = mXml画面定義.Xml最小発注数                'H26/06/04
+                newFrm変更.hXml画面定義.Xml最大発注数 = mXml画面定義.Xml最大発注数                'H26/06/04
+                newFrm変更.hXml画面定義.Xml画像ファイル名 = mXml画面定義.Xml画像ファイル名            'H27/02/15
+                newFrm変更.hXml画面定義.Xml免税区分 = mXml画面定義.Xml免税区分                      'H27/02/26
+                newFrm変更.hXml画面定義.Xml付与ポイント = mXml画面定義.Xml付与ポイント              'H27/06/23
+                newFrm変更.hXml画面定義.Xml発注区分 = mXml画面定義.Xml発注区分
+                newFrm変更.hXml画面定義.Xml発注単位 = mXml画面定義.Xml発注単位
+                newFrm変更.hXml画面定義.Xml発注停止 = mXml画面定義.Xml発注停止
+                newFrm変更.hXml画面定義.Xml発注点 = mXml画面定義.Xml発注点
+                newFrm変更.hXml画面定義.Xml適正在庫 = mXml画面定義.Xml適正在庫
+                newFrm変更.hXml画面定義.Xmlパーセント歩積み = mXml画面定義.Xmlパーセント歩積み          'H27/12/02
+                newFrm変更.hXml画面定義.Xml金額歩積み = mXml画面定義.Xml金額歩積み                  'H27/12/02
+                newFrm変更.hXml画面定義.Xml歩積みフラグ = mXml画面定義.Xml歩積みフラグ              'H27/12/02
+                newFrm変更.hXml画面定義.Xml素原価込 = mXml画面定義.Xml素原価込                      'H27/12/02
+                newFrm変更.hXml画面定義.Xml素原価 = mXml画面定義.Xml素原価                          'H27/12/02
+                newFrm変更.hXml画面定義.Xml素原価1込 = mXml画面定義.Xml素原価1込                      'H27/12/02
+                newFrm変更.hXml画面定義.Xml素原価1 = mXml画面定義.Xml素原価1                          'H27/12/02
+                newFrm変更.hXml画面定義.Xml素原価2込 = mXml画面定義.Xml素原価2込                      'H27/12/02
+                newFrm変更.hXml画面定義.Xml素原価2 = mXml画面定義.Xml素原価2                          'H27/12/02
+                newFrm変更.hXml画面定義.Xml特素原価込 = mXml画面定義.Xml特素原価込                      'H27/12/02
+                newFrm変更.hXml画面定義.Xml特素原価 = mXml画面定義.Xml特素原価                          'H27/12/02
+                newFrm変更.hXml画面定義.Xml帳票ヘッダーA = mXml画面定義.Xml帳票ヘッダーA
+                newFrm変更.hXml画面定義.Xmlプリンター = mXml画面定義.Xmlプリンター
+                newFrm変更.gblnRead_only = False
+                newFrm変更.ShowDialog()
                 ' The screen is reset only when the edit form reports that it saved.
-                If newFrm變更.gblnSetFlag = True Then
+                If newFrm変更.gblnSetFlag = True Then
                     Call sub画面初期化()
                 End If
 
@@ -553,7 +550,7 @@ Partial Public Class ProductCsvImportForm
                     lblTenpoNM.Visible = True
                 End If
 
-                newFrm變更 = Nothing
+                newFrm変更 = Nothing
 
                 CntFP.cntsubFP_Disp(1)
 

@@ -429,7 +429,7 @@ Partial Public Class ProductCsvImportForm
                 VB.MsgBox("有効なデーターがありません。")
                 FncCSV_File_Cheak = False
             Else
-                gstrCSV_File_Co = intCnt
+                gintCSV_File_Co = intCnt
             End If
         End If
     End Function
@@ -455,7 +455,7 @@ Partial Public Class ProductCsvImportForm
         ' Data rows are stored from index 1, and index 0 is left unused. The size comes from the
         ' count saved by FncCSV_File_Cheak, so the file must still have the lines it had when
         ' checked. Earlier contents are discarded.
-        ReDim gudtSYOHN(gstrCSV_File_Co)
+        ReDim gudtSYOHN(gintCSV_File_Co)
 
         ' The bar's maximum is taken from the text of lblRead_Co, which must hold a number.
         CntFP.mcntFPintPbar(0) = Trim(lblRead_Co.Text)
@@ -634,18 +634,18 @@ Partial Public Class ProductCsvImportForm
         If FncNumeric_check(strData, intNumeric) = True Then       '数値チェック
             If FncZero_check(strData, intZero, intNumeric) = True Then   '0より大きいチェック
                 If FncByte_check(strData, intByte, intNumeric) = True Then      'バイト数チェック
-                    FncFncCSV_Data_Set(intLine, intXml, strData)
+                    FncCSV_Data_Set(intLine, intXml, strData)
                 Else
-                    FncFncCSV_Data_Set(intLine, 190, "1")               'エラー
-                    FncFncCSV_Data_Set(intLine, 191, strName & "(B)")
+                    FncCSV_Data_Set(intLine, 190, "1")               'エラー
+                    FncCSV_Data_Set(intLine, 191, strName & "(B)")
                 End If
             Else
-                FncFncCSV_Data_Set(intLine, 190, "1")                   'エラー
-                FncFncCSV_Data_Set(intLine, 191, strName & "(Z)")
+                FncCSV_Data_Set(intLine, 190, "1")                   'エラー
+                FncCSV_Data_Set(intLine, 191, strName & "(Z)")
             End If
         Else
-            FncFncCSV_Data_Set(intLine, 190, "1")                       'エラー
-            FncFncCSV_Data_Set(intLine, 191, strName & "(N)")
+            FncCSV_Data_Set(intLine, 190, "1")                       'エラー
+            FncCSV_Data_Set(intLine, 191, strName & "(N)")
         End If
 
     End Function

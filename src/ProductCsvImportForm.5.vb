@@ -15,7 +15,7 @@ Partial Public Class ProductCsvImportForm
 	''<returns></returns>
 	'''<remarks></remarks>
 	''=========================================================================================    
-	Private Function FncFncCSV_Data_Set(ByVal intLine As Integer, ByVal intXml As Integer, ByVal strData As String) As Boolean
+	Private Function FncCSV_Data_Set(ByVal intLine As Integer, ByVal intXml As Integer, ByVal strData As String) As Boolean
 		' Nothing below ever sets this to False. Every validation failure is recorded only on the
 		' row, through mintERR and a new entry in mstrErr.
 		Dim rtnFnc As Boolean = True

@@ -269,7 +269,7 @@ Public Module modH1280MH
 
 #Region " 処理 "
     Public gstrCSV_File_Name As String
-    Public gstrCSV_File_Co As Integer                       ''//ＣＳＶ行数
+    Public gintCSV_File_Co As Integer                       ''//ＣＳＶ行数
     Public gintOK_Co As Integer
     Public gintNG_Co As Integer
     Public gintYukouMax As Integer

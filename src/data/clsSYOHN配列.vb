@@ -60,7 +60,7 @@ Namespace Global.clsSYOHN配列
 #Region " 項目表 "
         ''' <summary>
         ''' テーブルの列。「列:スロット」はそのスロットの mbln有効 が True のときだけ変更、「列:*」は変更時に毎回、
-        ''' スロットなしは新規のみ。スロットは FncFncCSV_Data_Set の項目番号 (103→108, 104→121, 111〜121→122〜132)。
+        ''' スロットなしは新規のみ。スロットは FncCSV_Data_Set の項目番号 (103→108, 104→121, 111〜121→122〜132)。
         ''' </summary>
         Private Const C_SYOHN As String =
             "KAISYA TENPO CD SCD:4 NM:5 KANA:6 KIKAKU:7 BUMON:8 MAKER:9 CLASS:10 REPOT:11 HINBAN:12 COLOR:13 SSIZE:14 " &
