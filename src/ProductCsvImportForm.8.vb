@@ -730,12 +730,12 @@ Partial Public Class ProductCsvImportForm
     ''' </summary>
     Private Function FncDate_Check(ByVal intdate As Integer) As Boolean
         Dim result As Boolean = True
-        Dim strSync As String
+        Dim strDate As String
 
         If intdate = 0 Then
         Else
-            strSync = Format(intdate, "0000/00/00")
-            If IsDate(strSync) = True Then
+            strDate = Format(intdate, "0000/00/00")
+            If IsDate(strDate) = True Then
             Else
                 result = False
             End If
