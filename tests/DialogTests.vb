@@ -1,7 +1,7 @@
 Imports Oracle.DataAccess.Client
 Imports ProductCsvImport
 
-''' <summary>The dialogs of issue 6, opened as the program opens them; a timer works the open dialog.</summary>
+''' <summary>The dialogs, opened as the program opens them; a timer works the open dialog.</summary>
 Public Class DialogTests
 
     ''' <summary>Shows frm modally while act works it once it is up; closes it if act left it open.</summary>
@@ -130,16 +130,16 @@ Public Class DialogTests
                                            f.Controls.OfType(Of ComboBox)().First().Text = "PRN2"
                                            Click(f, "ＯＫ")
                                        End Sub)
-        Dim objXml As Object = CObj(gobjCommDB).Xml初期設定
+        Dim objXml = gobjCommDB.Xml初期設定
         Assert.Equal({"/tmp/in_new", "/tmp/out_new", "/tmp/pdf_new", "PRN2"}, {gstrIniCSV_READ_PATH, gstrIniCSV_WRITE_PATH, gstrIniPDF_PATH, gstrIniプリンター})
-        Assert.Equal({"/tmp/in_new", "/tmp/out_new", "/tmp/pdf_new", "PRN2"}, {CStr(objXml.XmlCSV_READ_PATH), CStr(objXml.XmlCSV_WRITE_PATH), CStr(objXml.XmlPDF_PATH), CStr(objXml.Xmlプリンター)})
+        Assert.Equal({"/tmp/in_new", "/tmp/out_new", "/tmp/pdf_new", "PRN2"}, {objXml.XmlCSV_READ_PATH, objXml.XmlCSV_WRITE_PATH, objXml.XmlPDF_PATH, objXml.Xmlプリンター})
 
         ShowWorked(New FrmH1280MH_設定, Sub(f)
                                            f.Controls.OfType(Of TextBox)().First().Text = "/tmp/other"
                                            Click(f, "キャンセル")
                                        End Sub)
         Assert.Equal("/tmp/in_new", gstrIniCSV_READ_PATH)
-        Assert.Equal("/tmp/in_new", CStr(objXml.XmlCSV_READ_PATH))
+        Assert.Equal("/tmp/in_new", objXml.XmlCSV_READ_PATH)
     End Sub
 
 End Class

@@ -133,10 +133,6 @@ Public Class ScreenDriver
         End Using
     End Function
 
-    Public Function Field(Of T)(ByVal strName As String) As T
-        Return CType(GetType(ProductCsvImportForm).GetField(strName, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(Form), T)
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
         mTimer.Stop()
         If Not Form.IsDisposed Then Form.Close()
