@@ -16,7 +16,7 @@ Partial Public Class ProductCsvImportForm
     ''' processed.
     ''' </summary>
     Private Function Fnc商品MF_処理_Insert() As Boolean
-        Dim r As Boolean = True
+        Dim blnRet As Boolean = True
         Dim i As Integer
         Dim AryIDX As Integer
         ' The number of rows to scan comes from the on-screen label, so the label must hold the
@@ -123,17 +123,17 @@ Partial Public Class ProductCsvImportForm
                                             gRET = .FncSyohnPR_InsertSelect配列()
                                             If gRET = True Then
                                             Else
-                                                r = False
+                                                blnRet = False
                                             End If
                                         End If
                                     Else
-                                        r = False
+                                        blnRet = False
                                     End If
                                 Else
-                                    r = False
+                                    blnRet = False
                                 End If
                             Else
-                                r = False
+                                blnRet = False
                             End If
                         End If
                         ' In this mode the count is set rather than added to, because there is
@@ -214,17 +214,17 @@ Partial Public Class ProductCsvImportForm
                                                 gRET = .FncSyohnPR_InsertSelect配列()
                                                 If gRET = True Then
                                                 Else
-                                                    r = False
+                                                    blnRet = False
                                                 End If
                                             End If
                                         Else
-                                            r = False
+                                            blnRet = False
                                         End If
                                     Else
-                                        r = False
+                                        blnRet = False
                                     End If
                                 Else
-                                    r = False
+                                    blnRet = False
                                 End If
                             End If
                             ' The count is added to across stores, e.g. 3 stores × 50 new rows
@@ -307,11 +307,11 @@ Partial Public Class ProductCsvImportForm
 
                                 If gRET = True Then
                                 Else
-                                    r = False
+                                    blnRet = False
                                 End If
                             End If
                         Else
-                            r = False
+                            blnRet = False
                         End If
                     End If
 
@@ -386,10 +386,10 @@ Partial Public Class ProductCsvImportForm
 
                                 If gRET = True Then
                                 Else
-                                    r = False
+                                    blnRet = False
                                 End If
                             Else
-                                r = False
+                                blnRet = False
                             End If
 
                         End If
@@ -400,7 +400,7 @@ Partial Public Class ProductCsvImportForm
             End If
         End If
 
-        Return r
+        Return blnRet
 
     End Function
 
@@ -409,24 +409,24 @@ Partial Public Class ProductCsvImportForm
                                     As Boolean
         ' Returns True when a row for this store and code already exists in the cached product
         ' table.
-        Dim r As Boolean = False
+        Dim blnRet As Boolean = False
         ' The key order (store, then code) has to match the primary key column order of gdtbSyohn.
         ' Rows.Find throws if the table has no primary key.
-        Dim strKEYDATA(1) As Object
+        Dim aobjKey(1) As Object
         Dim dtrSYOHON As DataRow
 
-        strKEYDATA(0) = intTenpo
-        strKEYDATA(1) = lngJAN
+        aobjKey(0) = intTenpo
+        aobjKey(1) = lngJAN
 
-        dtrSYOHON = gdtbSyohn.Rows.Find(strKEYDATA)
+        dtrSYOHON = gdtbSyohn.Rows.Find(aobjKey)
 
         If dtrSYOHON Is Nothing Then
-            r = False
+            blnRet = False
         Else
-            r = True
+            blnRet = True
         End If
 
-        Return r
+        Return blnRet
 
     End Function
 
@@ -435,22 +435,22 @@ Partial Public Class ProductCsvImportForm
                                      As Boolean
         ' Same lookup as FncSyhon_Check, done against the gdtbSyohnH cache. It has the same key
         ' order and primary key requirement.
-        Dim r As Boolean = False
-        Dim strKEYDATA(1) As Object
+        Dim blnRet As Boolean = False
+        Dim aobjKey(1) As Object
         Dim dtrSYOHONH As DataRow
 
-        strKEYDATA(0) = intTenpo
-        strKEYDATA(1) = lngJAN
+        aobjKey(0) = intTenpo
+        aobjKey(1) = lngJAN
 
-        dtrSYOHONH = gdtbSyohnH.Rows.Find(strKEYDATA)
+        dtrSYOHONH = gdtbSyohnH.Rows.Find(aobjKey)
 
         If dtrSYOHONH Is Nothing Then
-            r = False
+            blnRet = False
         Else
-            r = True
+            blnRet = True
         End If
 
-        Return r
+        Return blnRet
 
     End Function
 

@@ -487,20 +487,20 @@ Partial Public Class ProductCsvImportForm
     Private Function FncHinban_Check1(ByVal intMaker As Integer, ByVal strHinban As String) As Boolean
         FncHinban_Check1 = True                     'DEFAULT = True
         Dim aobjKey(1) As Object
-        Dim NewRow As DataRow
+        Dim dtrHinban As DataRow
 
         aobjKey(0) = intMaker
         aobjKey(1) = strHinban
 
         ' Rows.Find with a key array needs gdtbHinban to have a primary key of MAKER then HINBAN,
         ' in that order.
-        NewRow = gdtbHinban.Rows.Find(aobjKey)
+        dtrHinban = gdtbHinban.Rows.Find(aobjKey)
 
-        If NewRow Is Nothing Then
-            NewRow = gdtbHinban.NewRow
-            NewRow("MAKER") = intMaker
-            NewRow("HINBAN") = strHinban
-            gdtbHinban.Rows.Add(NewRow)
+        If dtrHinban Is Nothing Then
+            dtrHinban = gdtbHinban.NewRow
+            dtrHinban("MAKER") = intMaker
+            dtrHinban("HINBAN") = strHinban
+            gdtbHinban.Rows.Add(dtrHinban)
             FncHinban_Check1 = False
         Else
             FncHinban_Check1 = True
