@@ -537,9 +537,8 @@ Partial Public Class ProductCsvImportForm
 
                     For intLine = 1 To intRead_Co
                         With gudtSYOHN(intLine)
-                            ' Only rows flagged with mblnTaisyou by Fnc商品MF_処理_Update are taken.
-                            ' That update must run first in the same import; otherwise no row
-                            ' qualifies and nothing is inserted.
+                            ' Only rows flagged with mblnTaisyou by Fnc商品MF_処理_Insert or _Update
+                            ' are taken, so those must run first in the same import.
                             If .mintERR = 0 And .mblnTaisyou = True Then
                                 intTenpo = .mintTENPO
                                 lngCD = .mlngCD
@@ -722,7 +721,7 @@ Partial Public Class ProductCsvImportForm
                     For intLine = 1 To intRead_Co
                         With gudtSYOHN(intLine)
                             ' As in the insert pass, only rows flagged with mblnTaisyou by
-                            ' Fnc商品MF_処理_Update are candidates.
+                            ' Fnc商品MF_処理_Insert or _Update are candidates.
                             If .mintERR = 0 And .mblnTaisyou = True Then
                                 intTenpo = .mintTENPO
                                 lngCD = .mlngCD
@@ -888,8 +887,8 @@ Partial Public Class ProductCsvImportForm
 
                 For intLine = 1 To intRead_Co
                     With gudtSYOHN(intLine)
-                        ' Only rows flagged by Fnc商品MF_処理_Update take part, so that update must
-                        ' run before this.
+                        ' Only rows flagged by Fnc商品MF_処理_Insert or _Update take part, so those
+                        ' must run before this.
                         If .mintERR = 0 And .mblnTaisyou = True Then
 
                             intTenpo = .mintTENPO

@@ -142,7 +142,7 @@ Partial Public Class ProductCsvImportForm
 
 
     ''' <summary>
-    ''' Returns decSou after tax, using the rate number of department intBUMON and the rate in force
+    ''' Returns decSou with tax added (blnTAX True) or taken out (False), using the rate number of department intBUMON and the rate in force
     ''' on intDATE. intKETA is handed to the shared tax object.
     ''' </summary>
     Private Function FncTAX_Comp(ByVal decSou As Decimal, ByVal blnTAX As Boolean, ByVal intBUMON As Integer, ByVal inttaxkubn As Integer, ByVal intDATE As Integer, ByVal intKETA As Integer) As Decimal
@@ -413,8 +413,7 @@ Partial Public Class ProductCsvImportForm
         'Fkeyの表示設定
         '---------------------------------
         Fkey(1) = True     ' 変更
-        ' Fkey is declared without a size, so it must already hold at least 22 elements before
-        ' this runs. Indexes not set here (0, 2, 4, 14 to 16, 18 to 20) keep their previous
+        ' Indexes not set here (0, 2, 4, 14 to 16, 18 to 20, 22 to 24) keep their previous
         ' values.
         Fkey(3) = True
 

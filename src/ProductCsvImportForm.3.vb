@@ -13,7 +13,7 @@ Partial Public Class ProductCsvImportForm
     Private Sub FrmH1280MH_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
 
         Dim i As Integer
-        ' Clears all 81 entries, 0 to 80, of gobjSyohn.mbln有効 each time the form is shown.
+        ' Clears entries 0 to 80 of gobjSyohn.mbln有効 each time the form is shown.
         For i = 0 To 80
             gobjSyohn.mbln有効(i) = False
         Next i
@@ -21,7 +21,7 @@ Partial Public Class ProductCsvImportForm
         Call subXml_画面定義_Read()
 
         ' When item 2 has flag 1 and a column above zero, the store label pair is hidden. The same
-        ' test runs again after F21 changes the definition, so both places must stay alike.
+        ' test runs again after Shift+F9 changes the definition, so both places must stay alike.
         If gudt項目Data(2).intFlag = 1 And gudt項目Data(2).intColam > 0 Then
             lblTenpo.Visible = False
             lblTenpoNM.Visible = False
@@ -305,7 +305,7 @@ Partial Public Class ProductCsvImportForm
 
                 '－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－－
             Case 9  '定義確認
-                ' Read-only view. Unlike F21, no definition fields are copied into this form.
+                ' Read-only view. Unlike Shift+F9, no definition fields are copied into this form.
                 Dim newFrm変更 As New FrmH1280MH_変更
                 newFrm変更.gblnRead_only = True
                 newFrm変更.ShowDialog()

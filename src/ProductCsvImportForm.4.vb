@@ -63,7 +63,7 @@ Partial Public Class ProductCsvImportForm
 
         With gobjCommDB
             '書込前メッセージ表示
-            If .FncGET_MSG(26, 26) = (True) Then
+            If .FncGET_MSG(26, 26) = True Then
                 CntFP.mcntFPstrMsg = .mstrMsg_1
             End If
         End With

@@ -28,13 +28,13 @@ Partial Public Class ProductCsvImportForm
         gHeaderTitle = Trim(pSpritData(1))
 
         pSpritData = Split(mXml画面定義.Xml種別, ",")
-        ' Index 2 is assigned without Trim, unlike index 1 on the next line. Surrounding spaces in
-        ' this field reach gint1LineFlag unchanged.
+        ' Index 2 is converted to Integer without Trim, unlike index 1 on the next line; the
+        ' conversion itself ignores surrounding spaces.
         gint1LineFlag = pSpritData(2)
         gstr種別 = Trim(pSpritData(1))
 
         pSpritData = Split(mXml画面定義.Xmlヘダー, ",")
-        ' The same untrimmed index 2 rule applies to gint2LineFlag. This entry needs at least
+        ' Index 2 is converted the same way for gint2LineFlag. This entry needs at least
         ' three comma fields.
         gint2LineFlag = pSpritData(2)
 
