@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' 画面定義の確認 (F9 読取専用) と変更 (Shift+F9)。行 nn は項目番号 nn の定義 (対象・列・ＭＦﾁｪｯｸ)。
