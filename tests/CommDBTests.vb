@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Text
 Imports jp.co.Brirolio.Vbac.common
-Imports ProductCsvImport
 
 ''' <summary>gobjCommDB against the shipped settings and the real database.</summary>
 Public Class CommDBTests

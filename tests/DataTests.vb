@@ -1,4 +1,3 @@
-Imports ProductCsvImport
 Imports Oracle.DataAccess.Client
 
 ''' <summary>Data classes and calculators through the globals, as the form uses them (company 91).</summary>

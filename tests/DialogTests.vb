@@ -1,5 +1,4 @@
 Imports Oracle.DataAccess.Client
-Imports ProductCsvImport
 
 ''' <summary>The dialogs, opened as the program opens them; a timer works the open dialog.</summary>
 Public Class DialogTests

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Threading
-Imports ProductCsvImport
 
 ''' <summary>mFrmRptPrint: PDF, print to the stand-in queue, preview, page breaks.</summary>
 Public Class ReportTests

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Reflection
 
 ''' <summary>F12 実行 from the screen: stores chosen on 対象店舗, the CSV read with F11/F10, then F12; the rows read back.</summary>
